@@ -26,6 +26,11 @@ Module Module1
     Public MainForm As Form
     Public logoption As Boolean
 
+    Public Sub Main()
+        MainForm = New Predict
+        Application.Run(MainForm)
+    End Sub
+
     ''' <summary>
     ''' Shows the contents of error.txt from FoldPath, with each line preceded by a carriage return.
     ''' Nothing is shown when the file is missing.

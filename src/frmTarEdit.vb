@@ -6,6 +6,10 @@ Friend Class frmTarEdit
 	Inherits System.Windows.Forms.Form
     Dim originaltext As String
     Dim newtext As String
+    ''' <summary>
+    ''' The workspace file that this editor loads and saves; frmWxEdit sets wxstn.dat.
+    ''' </summary>
+    Protected DataFile As String = "values.dat"
 
 	Public Sub New()
 		MyBase.New()
@@ -58,7 +62,7 @@ Friend Class frmTarEdit
         On Error GoTo ERR_FileOpen
         Dim ErrorString As String
 
-        InitFile = FoldPath & "\values.dat"
+        InitFile = FoldPath & "\" & DataFile
 
         If (Not FileExists(InitFile, 1)) Then CheckFiles(InitFile)
 
@@ -151,7 +155,7 @@ EXIT_Load:
         On Error GoTo ERR_FileOpen
         Dim ErrorString As String
 
-        InitFile = FoldPath & "\values.dat"
+        InitFile = FoldPath & "\" & DataFile
 
         Dim iFile As Integer
 

@@ -171,7 +171,7 @@ Friend Class Predict
     Sub OPENWORK_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mi_open_workspace.Click
         Dim FoundFile As String
         ' The clear, fit, zoom and pan code read the window size from MainForm.
-        MainForm = ActiveForm
+        MainForm = Me
         Dim dlg As New OpenFileDialog
         dlg.CheckFileExists = True
         dlg.CheckPathExists = True
@@ -182,9 +182,9 @@ Friend Class Predict
         dlg.Title = "Select PFAS initialization file"
         If dlg.ShowDialog() = DialogResult.OK Then
             FoundFile = dlg.FileName
-            Dim index As Integer = FoundFile.LastIndexOf("\")
+            Dim index As Integer = FoundFile.LastIndexOf(IO.Path.DirectorySeparatorChar)
             ' The workspace is the folder holding the chosen file, taken up to the last
-            ' backslash. If the dialog is cancelled, FoldPath keeps its previous value and the
+            ' directory separator. If the dialog is cancelled, FoldPath keeps its previous value and the
             ' steps below still run.
             FoldPath = FoundFile.Substring(0, index)
         End If
