@@ -98,7 +98,7 @@ Friend Class frmFuelEdit
         End If
 
         If originaltext <> newtext Then
-            File.Delete(FoldPath & "fbp.gif")
+            File.Delete(FoldPath & "\fbp.gif")
             RecalNotice()
         End If
         Me.Close()
@@ -111,7 +111,7 @@ ErrHnd: Dim ErrDesc As String = "Error # " & Str(Err.Number) & " was generated b
 ErrExit:
 	End Sub
 	
-	Private Sub Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles b_cancel.Click
 		DataFlag = 0
         Me.Close()
 	End Sub

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Windows.Forms
 
 ''' <summary>
 ''' A new, empty workspace folder for one test, opened as the program opens one: FoldPath holds it.
@@ -16,6 +17,23 @@ Module Workspace
         If defaults Then PFAS.CheckFiles(folder)
         Return folder
     End Function
+
+    ''' <summary>
+    ''' Presses OK on the next message box that the program shows, so that a job whose every path
+    ''' ends in a notice does not wait for a person.
+    ''' </summary>
+    Sub AnswerMessageBox()
+        Dim answer As New Timer With {.Interval = 100}
+        AddHandler answer.Tick, Sub()
+                                    For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                        If open.Modal Then
+                                            answer.Stop()
+                                            open.Close()
+                                        End If
+                                    Next
+                                End Sub
+        answer.Start()
+    End Sub
 
     Function Lines(ByVal folder As String, ByVal name As String) As String()
         Return File.ReadAllLines(Path.Combine(folder, name))
