@@ -581,7 +581,7 @@ Finish:
     ''' Returns False without touching the display when the gif does not exist.
     ''' </summary>
     Public Function ShowImage(ByVal gif As String, ByVal cellsize As Single, ByVal ncols As Single) As Boolean
-        Dim a As Form.ControlCollection
+        Dim a As Control.ControlCollection
         Dim nrows, newrows, newcols As Integer
         Dim rowmult As Single
         Dim mainrows, maincols As Integer
@@ -613,7 +613,7 @@ Finish:
                 ' is set.
                 PB.Image.Dispose()
             End If
-            PB.Image = Image.FromFile(gif)
+            PB.Image = Image.FromFile(IO.Path.GetFullPath(gif))
             PB.Tag = gif
 
             PB.Enabled = True

@@ -24,7 +24,7 @@ Friend Class frmWxRpt
         Dim theArray As String()
         Dim InitID As Integer = FreeFile()
 
-        InitFile = FoldPath & "\ffmct.dat"
+        InitFile = FoldPath & "\FFMCt.dat"
 
         ' If the file is missing, the form opens with an empty grid and no message.
         If Not FileExists(InitFile) Then

@@ -12,7 +12,7 @@ Public Class FuelTests
         Dim codes As DataTable = form.DataGrid1.DataSource
         codes.Rows(0)("Code") = 15
         ' Every save of a changed code ends in the recalibration notice.
-        Workspace.AnswerMessageBox()
+        Workspace.AnswerNextDialog()
         form.b_save.PerformClick()
         Assert.False(File.Exists(Path.Combine(folder, "fbp.gif")))
         Assert.Equal("M1 15", Lines(folder, "fbp.ini")(0))

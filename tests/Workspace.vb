@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Windows.Forms
+Imports System.Diagnostics
 
 ''' <summary>
 ''' A new, empty workspace folder for one test, opened as the program opens one: FoldPath holds it.
@@ -19,10 +20,10 @@ Module Workspace
     End Function
 
     ''' <summary>
-    ''' Presses OK on the next message box that the program shows, so that a job whose every path
-    ''' ends in a notice does not wait for a person.
+    ''' Closes the next message box or report that the program shows modally, so that a job whose
+    ''' every path ends in one does not wait for a person.
     ''' </summary>
-    Sub AnswerMessageBox()
+    Sub AnswerNextDialog()
         Dim answer As New Timer With {.Interval = 100}
         AddHandler answer.Tick, Sub()
                                     For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
@@ -33,6 +34,37 @@ Module Workspace
                                     Next
                                 End Sub
         answer.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Waits, up to a minute, for a run script that was started without waiting to leave the file
+    ''' with the given text in it.
+    ''' </summary>
+    Function WaitFor(ByVal folder As String, ByVal name As String, Optional ByVal text As String = "") As String
+        Dim file As String = Path.Combine(folder, name)
+        Dim content As String = ""
+        Dim watch As Stopwatch = Stopwatch.StartNew()
+        Do While watch.Elapsed.TotalSeconds < 60
+            Try
+                content = IO.File.ReadAllText(file)
+                If content.Contains(text) Then Return content
+            Catch ex As IOException
+            End Try
+            Threading.Thread.Sleep(200)
+        Loop
+        Throw New TimeoutException(name & " was not written: " & content)
+    End Function
+
+    ''' <summary>
+    ''' An ESRI ASCII grid of 40 by 30 cells of half a unit from (-130, 50), nodata in the three
+    ''' western columns, with value(row, col) in the others.
+    ''' </summary>
+    Sub WriteGrid(ByVal folder As String, ByVal name As String, ByVal value As Func(Of Integer, Integer, Integer))
+        Dim lines As New List(Of String) From {"ncols 40", "nrows 30", "xllcorner -130", "yllcorner 50", "cellsize 0.5", "nodata_value -9999"}
+        For row As Integer = 0 To 29
+            lines.Add(String.Join(" ", Enumerable.Range(0, 40).Select(Function(col) If(col < 3, -9999, value(row, col)))))
+        Next
+        IO.File.WriteAllLines(Path.Combine(folder, name), lines)
     End Sub
 
     Function Lines(ByVal folder As String, ByVal name As String) As String()
