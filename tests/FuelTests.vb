@@ -12,8 +12,9 @@ Public Class FuelTests
         Dim codes As DataTable = form.DataGrid1.DataSource
         codes.Rows(0)("Code") = 15
         ' Every save of a changed code ends in the recalibration notice.
-        Workspace.AnswerNextDialog()
-        form.b_save.PerformClick()
+        Using Workspace.AnswerDialogs()
+            form.b_save.PerformClick()
+        End Using
         Assert.False(File.Exists(Path.Combine(folder, "fbp.gif")))
         Assert.Equal("M1 15", Lines(folder, "fbp.ini")(0))
     End Sub

@@ -29,10 +29,11 @@ Public Class RunTests
     Public Sub LongRangeRunWritesTheProbableExtentsGrid()
         File.WriteAllText(Path.Combine(folder, "pex.dat"), "Jul 0.5")
         File.WriteAllText(Path.Combine(folder, "psp.dat"), "Jul 0.5")
+        PFAS.logoption = True
         Dim form As New PFAS.frmPmapEdit()
         form.Show()
         form.b_run.PerformClick()
-        WaitFor(folder, "pfin.grd", "nodata_value")
+        WaitFor(folder, "long.log", "---Process complete")
         Dim pfin As String() = Lines(folder, "pfin.grd")
         Assert.Equal(Lines(folder, "fbp.grd").Take(6), pfin.Take(6))
         Assert.Equal(36, pfin.Length)
@@ -46,20 +47,37 @@ Public Class RunTests
         form.Show()
         ' The ODBC source goes straight to the run; the Diurnal one first asks for the weather.
         form.rb_odbc.Checked = True
+        PFAS.logoption = True
         form.b_run.PerformClick()
-        WaitFor(folder, "ign.grd", "nodata_value")
-        Assert.Equal(4 * 24, WaitFor(folder, "FFMCt.dat", "Aug 3 2011 2300").Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length)
+        WaitFor(folder, "short.log", "---Process complete")
+        Assert.Equal(Lines(folder, "fbp.grd").Take(6), Lines(folder, "ign.grd").Take(6))
+        Dim hours As String() = Lines(folder, "FFMCt.dat")
+        Assert.Equal(4 * 24, hours.Length)
+        Assert.Equal("Aug 3 2011 2300 24 70 12 144 0 87", hours.Last())
         Assert.Contains("File ODBC", Lines(folder, "wx.ini"))
     End Sub
 
     <Fact>
     Public Sub StatisticsReportsTheProbableExtentsGrid()
         Workspace.WriteGrid(folder, "pfin.grd", Function(row, col) row)
-        Workspace.AnswerNextDialog()
-        main.mi_statistics.PerformClick()
+        Using Workspace.AnswerDialogs()
+            main.mi_statistics.PerformClick()
+        End Using
         Dim report As String() = Lines(folder, "stats.rpt")
         Assert.Contains("Cells with data: 1110", report)
         Assert.Contains("Highest: 29", report)
+    End Sub
+
+    <Fact>
+    Public Sub HourlyDataTableShowsTheRunsHourlyWeather()
+        File.WriteAllLines(Path.Combine(folder, "FFMCt.dat"), {"Jul 31 2011 0000 24 70 12 144 0 87", "Jul 31 2011 0100 25.04 68 12 144 0 87.5"})
+        Using Workspace.AnswerDialogs()
+            main.mi_hourly_data.PerformClick()
+        End Using
+        Dim hours As DataTable = PFAS.frmWxRpt.DefInstance.DataGrid1.DataSource
+        Assert.Equal(2, hours.Rows.Count)
+        Assert.Equal("25", hours.Rows(1)("Temp"))
+        Assert.Equal("87.5", hours.Rows(1)("FFMC"))
     End Sub
 
     <Fact>

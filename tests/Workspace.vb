@@ -20,21 +20,19 @@ Module Workspace
     End Function
 
     ''' <summary>
-    ''' Closes the next message box or report that the program shows modally, so that a job whose
-    ''' every path ends in one does not wait for a person.
+    ''' Closes every message box or report that the program shows modally until it is disposed, so
+    ''' that a job whose every path ends in one does not wait for a person.
     ''' </summary>
-    Sub AnswerNextDialog()
+    Function AnswerDialogs() As Timer
         Dim answer As New Timer With {.Interval = 100}
         AddHandler answer.Tick, Sub()
                                     For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                        If open.Modal Then
-                                            answer.Stop()
-                                            open.Close()
-                                        End If
+                                        If open.Modal Then open.Close()
                                     Next
                                 End Sub
         answer.Start()
-    End Sub
+        Return answer
+    End Function
 
     ''' <summary>
     ''' Waits, up to a minute, for a run script that was started without waiting to leave the file
