@@ -114,6 +114,7 @@ Do While Not EOF(i)  'Read records until end of file is reached
                 ' outside 5..9 falls back to May.
                 n = CInt(Init) - 5
             End If
+            ddb_month.Items.Clear()
             ddb_month.Items.Add("May")
             ddb_month.Items.Add("June")
             ddb_month.Items.Add("July")

@@ -120,7 +120,8 @@ Friend Class frmPmapEdit
                     ' Months 5 to 9 map to list indexes 0 to 4 (May to September). A missing MONTH
                     ' defaults to July, and anything out of range falls back to May.
                     month = CShort(sval) - 5
-                    ' Items are added each time a MONTH line is read.
+                    ' The list is filled afresh each time a MONTH line is read.
+                    ddb_month.Items.Clear()
                     ddb_month.Items.Add("May")
                     ddb_month.Items.Add("June")
                     ddb_month.Items.Add("July")
@@ -211,7 +212,7 @@ BadReading:
             Exit Sub
         End If
         If Not IsNumeric(tb_ndays.Text) Then
-            MsgBox("Length (duration) & msg")
+            MsgBox("Length (duration)" & error_msg)
             tb_ndays.Focus()
             Exit Sub
         End If

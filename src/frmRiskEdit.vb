@@ -160,7 +160,8 @@ Friend Class frmRiskEdit
 						' Month numbers 5 to 9 map to list indexes 0 to 4.
 						temp = CInt(aval) - 5
 					End If
-					' The month names are only added when a MONTH line is read.
+					' The month names are filled afresh when a MONTH line is read.
+					ddb_month.Items.Clear()
 					ddb_month.Items.Add("May")
 					ddb_month.Items.Add("June")
 					ddb_month.Items.Add("July")

@@ -3,7 +3,8 @@ Imports Xunit
 
 ''' <summary>
 ''' The editors of Edit > Weather Stations and Edit > Diurnal Values, and the weather dialog of a
-''' Diurnal short-range run, each shown on a workspace and saved through its own buttons.
+''' Diurnal short-range run, each shown on a workspace and saved through its own buttons; the
+''' Month lists of the three run dialogs.
 ''' </summary>
 Public Class DialogTests
     Private ReadOnly folder As String = Workspace.Make()
@@ -56,5 +57,19 @@ Public Class DialogTests
         form.b_cancel.PerformClick()
         Assert.NotEqual(0, PFAS.CancelFlag)
         Assert.Equal("TEMP 24", Lines(folder, "wx.ini")(10))
+    End Sub
+
+    <Fact>
+    Public Sub RunDialogsListFiveMonthsOnEachOpening()
+        Using Workspace.AnswerDialogs()
+            For opening As Integer = 1 To 2
+                PFAS.frmFgmEdit.DefInstance.ShowDialog()
+                PFAS.frmPmapEdit.DefInstance.ShowDialog()
+                PFAS.frmRiskEdit.DefInstance.ShowDialog()
+            Next
+        End Using
+        Assert.Equal(5, PFAS.frmFgmEdit.DefInstance.ddb_month.Items.Count)
+        Assert.Equal(5, PFAS.frmPmapEdit.DefInstance.ddb_month.Items.Count)
+        Assert.Equal(5, PFAS.frmRiskEdit.DefInstance.ddb_month.Items.Count)
     End Sub
 End Class
