@@ -2,9 +2,8 @@ Imports System.IO
 Imports Xunit
 
 ''' <summary>
-''' The editors of Edit > Weather Stations and Edit > Diurnal Values, and the weather dialog of a
-''' Diurnal short-range run, each shown on a workspace and saved through its own buttons; the
-''' Month lists of the three run dialogs.
+''' The editors of the Edit menu and the weather dialog of a Diurnal short-range run, each shown on
+''' a workspace and saved through its own buttons; the Month lists of the three run dialogs.
 ''' </summary>
 Public Class DialogTests
     Private ReadOnly folder As String = Workspace.Make()
@@ -19,6 +18,59 @@ Public Class DialogTests
         Assert.True(form.IsDisposed)
         Assert.Equal({"Clover_Bar 53.57 -113.35 1073", "Joyce_Lake 59.65 -108.19 300", "Peace_River 56.23 -117.45 634"}, Lines(folder, "wxstn.dat"))
         Assert.Equal({"Cabin  66.23  -128.65", "Mine  51.517  -109.183", "Tower  53.317  -132.767"}, Lines(folder, "values.dat"))
+    End Sub
+
+    <Fact>
+    Public Sub ValuesAtRiskSavesAnEditedPlace()
+        File.WriteAllLines(Path.Combine(folder, "values.dat"), {"Cabin 66.23 -128.65 300", "Fire Tower  53.317 -132.767 450"})
+        Dim form As New PFAS.frmTarEdit()
+        form.Show()
+        Dim places As DataTable = form.DataGrid1.DataSource
+        places.Rows(1)("Elevation") = 500
+        form.Save.PerformClick()
+        Assert.Equal({"Cabin 66.23 -128.65 300", "Fire Tower 53.317 -132.767 500"}, Lines(folder, "values.dat"))
+    End Sub
+
+    <Fact>
+    Public Sub AnalysisParametersSavesAnEditedValueAndKeepsTheOthers()
+        Dim main As New PFAS.Predict()
+        PFAS.MainForm = main
+        Dim form As New PFAS.frmPfasEdit()
+        form.Show()
+        form.Text1.Text = "33"
+        Using Workspace.AnswerDialogs()
+            form.Save.PerformClick()
+        End Using
+        Assert.Equal({"DMCex 33", "WxFactor 1.5", "WnFactor 0.6", "idw_pow 2", "minyears 25", "Diurnal EQ"}, Lines(folder, "pfas.ini"))
+        ' Without Logfile true, the Reports menu's Log File item is turned off.
+        Assert.False(main.mi_log_file.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub DatabaseParametersSavesAnEditedValue()
+        Dim form As New PFAS.frmOdbcEdit()
+        form.Show()
+        form.t_table.Text = "daily_weather"
+        Using Workspace.AnswerDialogs()
+            form.b_save.PerformClick()
+        End Using
+        Dim odbc As String() = Lines(folder, "odbc.ini")
+        Assert.Equal(17, odbc.Length)
+        Assert.Equal({"dsn WBNP", "tablename daily_weather", "idfield stn"}, odbc.Take(3))
+    End Sub
+
+    <Fact>
+    Public Sub ClimateDataSavesAnEditedValueAndAGreenUpToggle()
+        Dim form As New PFAS.frmClimEdit()
+        form.Show()
+        form.Text1(0).Text = "-20"
+        form.Command1(0).PerformClick()
+        Using Workspace.AnswerDialogs()
+            form.Save.PerformClick()
+        End Using
+        Dim months As String() = Lines(folder, "climate.dat")
+        Assert.Equal("Jan -20 -26.5 -25.4 -999 9 M2 O1a 100", months(0).Trim())
+        Assert.Equal("May 16.7 1.4 8.1 -999 13 M2 O1a 80", months(4).Trim())
     End Sub
 
     <Fact>

@@ -1,5 +1,6 @@
 Imports System.Drawing
 Imports System.IO
+Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
@@ -42,6 +43,22 @@ Public Class RunTests
     End Sub
 
     <Fact>
+    Public Sub ProbableThreatsRunSavesItsValuesAndWritesTheProbableExtentsGrid()
+        File.WriteAllText(Path.Combine(folder, "pex.dat"), "Aug 0.5")
+        File.WriteAllText(Path.Combine(folder, "psp.dat"), "Aug 0.5")
+        PFAS.logoption = True
+        Dim form As New PFAS.frmRiskEdit()
+        form.Show()
+        form.ddb_month.SelectedIndex = 3
+        form.tb_dmc.Text = "40"
+        form.b_run.PerformClick()
+        WaitFor(folder, "risk.log", "---Process complete")
+        Assert.Equal({"YEAR 2011", "MONTH 8", "DAY 31", "NDAYS 1", "DMC 40", "MINPROB 0.3", "Direction Reverse", "Values values.dat"}, Lines(folder, "risk.ini"))
+        Assert.Equal(Lines(folder, "risk.ini"), Lines(folder, "sim.ini"))
+        Assert.Equal(Lines(folder, "fbp.grd").Take(6), Lines(folder, "pfin.grd").Take(6))
+    End Sub
+
+    <Fact>
     Public Sub ShortRangeRunWritesTheHourlyWeatherAndTheBurnedArea()
         Dim form As New PFAS.frmFgmEdit()
         form.Show()
@@ -66,6 +83,37 @@ Public Class RunTests
         Dim report As String() = Lines(folder, "stats.rpt")
         Assert.Contains("Cells with data: 1110", report)
         Assert.Contains("Highest: 29", report)
+    End Sub
+
+    <Fact>
+    Public Sub ValuesAtRiskReportsTheCellOfEachPlace()
+        For Each name As String In {"pex.grd", "psp.grd", "pfin.grd"}
+            Workspace.WriteGrid(folder, name, Function(row, col) 100 * row + col)
+        Next
+        File.WriteAllLines(Path.Combine(folder, "values.dat"), {"Lake 52.2 -120.3", "Cabin 66.23 -128.65"})
+        Using Workspace.AnswerDialogs()
+            main.mi_report_values.PerformClick()
+        End Using
+        Assert.Equal({"Lake: 2519", "Cabin: outside the grid"}, Lines(folder, "values.rpt"))
+    End Sub
+
+    <Fact>
+    Public Sub LogFileShowsTheLog()
+        File.WriteAllLines(Path.Combine(folder, "long.log"), {"---Starting pexgrid.exe", "---Process complete"})
+        Dim shown As New List(Of String)
+        Using Workspace.AnswerDialogs(shown)
+            main.mi_lr_log.PerformClick()
+        End Using
+        Assert.Contains(shown, Function(text) text.Contains("---Starting pexgrid.exe") AndAlso text.Contains("---Process complete"))
+    End Sub
+
+    <Fact>
+    Public Sub HourlyDataGraphShowsTheFFMCGraph()
+        File.WriteAllLines(Path.Combine(folder, "FFMCt.dat"), {"Jul 31 2011 0000 24 70 12 144 0 87", "Jul 31 2011 0100 25 68 12 144 0 87.5"})
+        main.mi_time_line.PerformClick()
+        Assert.True(File.Exists(Path.Combine(folder, "ffmct.gif")))
+        Assert.Equal(folder & "\ffmct.gif", main.PictureBox1.Tag)
+        Assert.Equal(New Size(480, 240), main.PictureBox1.Image.Size)
     End Sub
 
     <Fact>
@@ -116,6 +164,31 @@ Public Class RunTests
         File.SetLastWriteTime(gif, File.GetLastWriteTime(Path.Combine(folder, "fbp.grd")).AddMinutes(-1))
         PFAS.PlotMap("fbp")
         Assert.Equal(New Size(40, 30), main.PictureBox1.Image.Size)
+    End Sub
+
+    <Fact>
+    Public Sub MapViewZoomsAtTheRightClickedPointFitsAndClears()
+        Using drawn As New Bitmap(400, 100)
+            drawn.Save(Path.Combine(folder, "hfi.gif"), Imaging.ImageFormat.Gif)
+        End Using
+        PFAS.ShowImage(folder & "\hfi.gif", 100, 400)
+        Dim fitted As Size = main.PictureBox1.ClientSize
+        ' A right-click near the right edge, then Zoom in from the context menu, keeps that edge in
+        ' the window.
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(main.PictureBox1, {New MouseEventArgs(MouseButtons.Right, 1, fitted.Width - 5, 10, 0)})
+        main.cm_zoomin.PerformClick()
+        Assert.Equal(New Size(fitted.Width * 1.5, fitted.Height * 1.5), main.PictureBox1.ClientSize)
+        Assert.Equal(fitted.Width - main.PictureBox1.Width, main.PictureBox1.Left)
+
+        main.cm_fit.PerformClick()
+        Assert.Equal(fitted, main.PictureBox1.ClientSize)
+        main.cm_zoomout.PerformClick()
+        Assert.Equal(New Size(fitted.Width * 0.66667, fitted.Height * 0.66667), main.PictureBox1.ClientSize)
+
+        main.cm_clear.PerformClick()
+        Assert.Equal("Nothing", main.PictureBox1.Tag)
+        Assert.NotNull(main.PictureBox1.Image)
     End Sub
 
     <Fact>

@@ -21,13 +21,16 @@ Module Workspace
 
     ''' <summary>
     ''' Closes every message box or report that the program shows modally until it is disposed, so
-    ''' that a job whose every path ends in one does not wait for a person.
+    ''' that a job whose every path ends in one does not wait for a person; shown, when given, takes
+    ''' the text of each control of each window closed.
     ''' </summary>
-    Function AnswerDialogs() As Timer
+    Function AnswerDialogs(Optional ByVal shown As List(Of String) = Nothing) As Timer
         Dim answer As New Timer With {.Interval = 100}
         AddHandler answer.Tick, Sub()
                                     For Each open As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                        If open.Modal Then open.Close()
+                                        If Not open.Modal Then Continue For
+                                        If shown IsNot Nothing Then shown.AddRange(open.Controls.Cast(Of Control).Select(Function(c) c.Text))
+                                        open.Close()
                                     Next
                                 End Sub
         answer.Start()
