@@ -68,7 +68,7 @@ Friend Class FrmWxCalc
         Do Until EOF(FF)
             InLine = LineInput(FF)
             position = InStr(InLine, " ")
-            value = Trim(Mid(InLine, position))
+            value = Trim(Mid(InLine, position + 1))
             If Not IsNumeric(value) Then
                 value = ""
             End If

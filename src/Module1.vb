@@ -481,7 +481,7 @@ Module Module1
 
         ' This runs only when no gif could be shown. FileExists shows a message box when the grid
         ' is missing as well.
-        If Not justread And FileExists(gridfile) Then
+        If Not justread AndAlso FileExists(gridfile) Then
             pplot = binpath & "\pplot.exe"
             If Not FileExists(pplot) Then
                 Exit Sub
@@ -494,12 +494,13 @@ Module Module1
             ' leading token is numeric, which is the first row of cell values. Keys are matched
             ' case-sensitively in lower case, and a value that is not numeric is taken as 0.
             While Not EOF(fileno)
-                txtline = LineInput(fileno)
+                ' A tab between key and value counts as a space.
+                txtline = Replace(LineInput(fileno), vbTab, " ")
                 ' InStr gives the 1-based position of the first space. Text before it is the key
-                ' and the rest is the value.
+                ' and the rest is the value; a line with no space has an empty key.
                 ivar = InStr(txtline, " ")
                 varname = Trim(Mid(txtline, 1, ivar))
-                xstring = Trim(Mid(txtline, ivar))
+                xstring = Trim(Mid(txtline, ivar + 1))
                 If IsNumeric(xstring) Then
                     ans = xstring
                 Else
@@ -607,13 +608,13 @@ Finish:
                 End If
             Next objptr
             If PB.Enabled Then
-                ' Image.FromFile keeps the gif locked until the image is disposed. Releasing the
-                ' previous image here lets the run scripts delete and rewrite their gifs. Enabled
-                ' doubles as the flag that an image is loaded, so it must only be True while Image
-                ' is set.
+                ' The previous image is released here. Enabled doubles as the flag that an image
+                ' is loaded, so it must only be True while Image is set.
                 PB.Image.Dispose()
             End If
-            PB.Image = Image.FromFile(IO.Path.GetFullPath(gif))
+            ' The gif is read into memory, so it is not kept locked and the run scripts and
+            ' PlotMap can delete and rewrite it while it is shown.
+            PB.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(gif)))
             PB.Tag = gif
 
             PB.Enabled = True

@@ -69,7 +69,7 @@ Friend Class frmBeckEdit
         Do Until EOF(FF)
             InLine = LineInput(FF)
             position = InStr(InLine, " ")
-            value = Trim(Mid(InLine, position))
+            value = Trim(Mid(InLine, position + 1))
             ' A non-numeric value shows as a blank box, so Save refuses it until it is filled in.
             If Not IsNumeric(value) Then
                 value = ""

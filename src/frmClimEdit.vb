@@ -86,8 +86,8 @@ Partial Friend Class frmClimEdit
             TempLine = LineInput(FileNumber)
             TempLine = Trim(TempLine)
             ' Blank lines and one-character lines are skipped. Row numbers count only the lines
-            ' kept.
-            If Len(TempLine) > 1 Then
+            ' kept, and lines past the fifteenth are not kept.
+            If Len(TempLine) > 1 And CounterLoop < 15 Then
                 CounterLoop = CounterLoop + 1
                 FileLines(CounterLoop) = TempLine
             End If
@@ -98,8 +98,9 @@ Partial Friend Class frmClimEdit
 
         For LineCount = 1 To CounterLoop
             TempLine = FileLines(LineCount)
-            ' Tabs and runs of spaces are collapsed to single spaces so Split gives one element
-            ' per column. For example "Jan<tab>10   2" becomes "Jan 10 2".
+            ' Tabs and runs of spaces are collapsed to single spaces, and a space left by a leading
+            ' tab is trimmed, so Split gives one element per column. For example "Jan<tab>10   2"
+            ' becomes "Jan 10 2".
             Do While InStr(TempLine, vbTab) > 0
                 TempLine = Replace(TempLine, vbTab, " ")
             Loop
@@ -107,7 +108,7 @@ Partial Friend Class frmClimEdit
                 TempLine = Replace(TempLine, "  ", " ")
             Loop
 
-            TempX = Split(TempLine, " ")
+            TempX = Split(Trim(TempLine), " ")
             ' Pad to 16 slots so a line with fewer columns leaves the missing ones empty; an empty
             ' value fails IsNumeric and the box shows blank.
             ReDim Preserve TempX(15)

@@ -77,7 +77,7 @@ Friend Class frmEnsembleEdit
             temp = Trim(Mid(Item_Renamed, 1, position))
             ' The space after the key stays in this slice and Trim drops it: "TEMP 1.5" gives
             ' position 5, key "TEMP", value "1.5".
-            TempStr = Trim(Mid(Item_Renamed, position))
+            TempStr = Trim(Mid(Item_Renamed, position + 1))
             If IsNumeric(TempStr) Then
                 TempData2 = TempStr
             Else

@@ -83,6 +83,10 @@ b_hoursdays.Text = "days"
 
 rb_use_igngrid.Checked = False
 rb_use_loc.Checked = True
+' The month list is filled before the read too, so May stands when fgm.ini has no Month line.
+ddb_month.Items.Clear()
+ddb_month.Items.AddRange(New Object() {"May", "June", "July", "August", "September"})
+ddb_month.SelectedIndex = 0
 
 InitFile = FoldPath & "\fgm.ini"
 If FileExists(InitFile, 1) = False Then CheckFiles(InitFile)
@@ -90,11 +94,10 @@ i = FreeFile
 FileOpen(i, InitFile, OpenMode.Input)
 Do While Not EOF(i)  'Read records until end of file is reached
     s = LineInput(i)
-    ' A line with no space gives 0 here, and Mid with a start of 0 raises an error. That jumps to
-    ' gsbPresetError, so no lines after it are read.
+    ' A line with no space gives 0 here, so its key is empty and the line is skipped.
     InitVal1 = InStr(s, " ")  'Find space in record
     Param = Trim(Mid(s, 1, InitVal1))  'Chop first part of record - parameter name
-    InitVal2 = Trim(Mid(s, InitVal1))  'Chop first part of record - parameter value
+    InitVal2 = Trim(Mid(s, InitVal1 + 1))  'Chop first part of record - parameter value
     ' Init keeps only numeric values. Word values such as ON or FILE are read again from the raw
     ' line with Mid(s, InitVal1).
     If IsNumeric(InitVal2) Then
@@ -203,7 +206,7 @@ Do While Not EOF(i)  'Read records until end of file is reached
     s = LineInput(i)
     InitVal1 = InStr(s, " ")  'Find space in record
     Param = Trim(Mid(s, 1, InitVal1))  'Chop first part of record - parameter name
-    InitVal2 = Trim(Mid(s, InitVal1))  'Chop first part of record - parameter value
+    InitVal2 = Trim(Mid(s, InitVal1 + 1))  'Chop first part of record - parameter value
     If IsNumeric(InitVal2) Then
         Init = InitVal2
     Else
@@ -372,7 +375,7 @@ Do While Not EOF(n)
     ' Here InitVal2 holds the key name and dummy holds the value. tworx1 is the value if it is
     ' numeric, otherwise "0".
     InitVal2 = Trim(Mid(s, 1, InitVal1))  'Chop first part of record - parameter name
-    dummy = Trim(Mid(s, InitVal1))  'Chop first part of record - parameter value
+    dummy = Trim(Mid(s, InitVal1 + 1))  'Chop first part of record - parameter value
     If IsNumeric(dummy) Then
         tworx1 = dummy
     Else

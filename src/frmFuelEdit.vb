@@ -58,8 +58,10 @@ Friend Class frmFuelEdit
 		Dim table As DataTable = DataGrid1.DataSource
         ' CurrentRows leaves out rows deleted in the grid.
         entry = table.Select(Nothing, Nothing, DataViewRowState.CurrentRows)
+        ' With no rows nothing is written, so the cached map stays and the dialog stays open.
         If entry.Length < 1 Then
             MsgBox("No Current Rows Found")
+            Exit Sub
         Else
             Dim treerow As Short = 0
             Dim filerow As Short = 0
@@ -149,10 +151,10 @@ ErrExit:
             ' file that only differs in whitespace counts as changed when saved.
             originaltext = originaltext & " " & test
             'replace tabs with spaces
-            test = Trim(test)
             While test.IndexOf(Chr(9)) >= 0
                 test = test.Replace(Chr(9), " ")
             End While
+            test = Trim(test)
             'replace consecutive spaces with one space
             While test.IndexOf("  ") >= 0
                 ' Repeated because one pass shortens long runs only partly: four spaces become

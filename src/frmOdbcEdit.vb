@@ -149,7 +149,7 @@ ErrorHandler:
 			StartPosition = InStr(FileLine, " ")
 			Ucasage = Trim(VB.Left(FileLine, StartPosition))
 			Dim LastParam As String
-			LastParam = Trim(Mid(FileLine, StartPosition))
+			LastParam = Trim(Mid(FileLine, StartPosition + 1))
 			' Keys match in any letter case. Unknown keys are ignored, and a repeated key leaves
 			' the last value in its box.
 			Select Case LCase(Ucasage)
@@ -240,7 +240,7 @@ ErrorHandler:
 		DataFlag = 1
 	End Sub
 	
-	Private Sub Text15_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles t_daily_query.TextChanged
+	Private Sub Text15_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles t_annual_query.TextChanged
 		DataFlag = 1
 	End Sub
 	

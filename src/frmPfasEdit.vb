@@ -183,7 +183,7 @@ LeaveFast:
             ' the value is "2".
             j = InStr(InLine, " ")
             setting = Trim(VB.Left(InLine, j))
-            value = Trim(Mid(InLine, j))
+            value = Trim(Mid(InLine, j + 1))
             ' A non-numeric value loads as an empty box, so Save rejects it until the user enters
             ' a number.
             If IsNumeric(value) Then

@@ -98,13 +98,17 @@ Friend Class frmPmapEdit
         b_trim_units.Text = "meters"
         rb_use_igngrid.Checked = False
         rb_use_loc.Checked = True
+        ' The month list is filled before the read too, so July stands when the file has no MONTH.
+        ddb_month.Items.Clear()
+        ddb_month.Items.AddRange(New Object() {"May", "June", "July", "August", "September"})
+        ddb_month.SelectedIndex = 2
         Do While Not EOF(f)
             txtline = LineInput(f)
             ' Each line is a key and a value split at the first space. Only numeric values are
             ' kept; other text becomes blank.
             p = InStr(txtline, " ")
             v = Trim(Mid(txtline, 1, p))
-            CR = Trim(Mid(txtline, p))
+            CR = Trim(Mid(txtline, p + 1))
             If IsNumeric(CR) Then
                 sval = CR
             Else
@@ -150,9 +154,9 @@ Friend Class frmPmapEdit
                         l_longitude.Text = "X (meters)"
                     End If
                 Case "MINPROB", "PMIN"
-                    ' A stored value below 1 is taken as a fraction and shown as a percentage, so
-                    ' 0.05 shows as 5.
-                    If sval <> "" AndAlso CSng(sval) < 1 Then
+                    ' A stored value up to 1 is taken as a fraction and shown as a percentage, so
+                    ' 0.05 shows as 5 and 1 as 100.
+                    If sval <> "" AndAlso CSng(sval) <= 1 Then
                         sval = CSng(sval) * 100
                     End If
                     tb_pmin.Text = sval
@@ -300,7 +304,7 @@ BadReading:
         NDAYS = CShort(tb_ndays.Text)
         IGNDAY = month
         Dim days As Short = 0
-        While (NDAYS > 0)
+        While (NDAYS > 0 And IGNDAY < 10)
             Select Case IGNDAY
                 Case 6, 9
                     NDAYS = NDAYS - 30

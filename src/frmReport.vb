@@ -15,7 +15,7 @@ Public Class frmReport
 	Private Sub frmReport_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim reply, ss As String
         Dim rw, RowAry() As String
-        Dim nr, Fmd0, fbytes As Integer
+        Dim nr, Fmd0 As Integer
 
         ' The caller must put the full file path in TextBox1.Tag before the form loads. If the
         ' load exits early, the designer's placeholder text stays in the box.
@@ -57,14 +57,13 @@ Public Class frmReport
             MsgBox(eRPT.Message & vbCr & "Unable to open log file")
             Exit Sub
         End Try
-        ' The whole file is read in one call, sized by its byte length.
-        fbytes = GetFileSize(rw)
-        reply = InputString(Fmd0, fbytes)
-        Me.TextBox1.Text = reply
-        FileClose(Fmd0)
+        ' The whole file is read in one call, to its end: a file with multi-byte characters holds
+        ' fewer characters than bytes. The file is closed even when the read fails.
+        Try
+            reply = File.ReadAllText(rw, System.Text.Encoding.Default)
+            Me.TextBox1.Text = reply
+        Finally
+            FileClose(Fmd0)
+        End Try
     End Sub
-    Private Function GetFileSize(ByVal filename As String)
-        Dim fil As New FileInfo(filename)
-        Return fil.Length
-    End Function
 End Class

@@ -133,6 +133,10 @@ Friend Class frmRiskEdit
 			CheckFiles(InitFile)
 		End If
 		
+		' The month list is filled before the read too, so May stands when risk.ini has no MONTH.
+		ddb_month.Items.Clear()
+		ddb_month.Items.AddRange(New Object() {"May", "June", "July", "August", "September"})
+		ddb_month.SelectedIndex = 0
 		infloc = FreeFile()
 		
 		FileOpen(infloc, InitFile, OpenMode.Input)
@@ -142,7 +146,7 @@ Friend Class frmRiskEdit
 			' line.
 			astart = InStr(astr, " ")
 			akey = Trim(Mid(astr, 1, astart))
-			msgstr = Trim(Mid(astr, astart))
+			msgstr = Trim(Mid(astr, astart + 1))
 			' Non-numeric values become empty, so the field is left blank.
 			If IsNumeric(msgstr) Then
 				aval = msgstr
@@ -182,9 +186,9 @@ Friend Class frmRiskEdit
 					If aval = "" Then
 						aval = CStr(0)
 					End If
-					' The file stores a fraction and the box shows a percent, so 0.05 becomes 5.
-					' Values of 1 or more are taken as already in percent.
-					If CSng(aval) < 1 Then
+					' The file stores a fraction and the box shows a percent, so 0.05 becomes 5 and
+					' 1 becomes 100. Values above 1 are taken as already in percent.
+					If CSng(aval) <= 1 Then
 						aval = CStr(CSng(aval) * 100)
 					End If
 					tb_minprob.Text = aval
@@ -224,8 +228,9 @@ FileOpenExit:
 		Dim ndays As Short
 		Dim day As Short
 		
-		' The month is not checked here because the list is drop-down only.
-		If Len(tb_year.Text) < 1 Or Len(tb_day.Text) < 1 Or Len(tb_ndays.Text) < 1 Or Len(tb_dmc.Text) < 1 Or Len(tb_minprob.Text) < 1 Then
+		' The month is not checked here because the list is drop-down only. The probability is
+		' converted below after risk.ini is opened, so it must be a number here, not just a point.
+		If Len(tb_year.Text) < 1 Or Len(tb_day.Text) < 1 Or Len(tb_ndays.Text) < 1 Or Len(tb_dmc.Text) < 1 Or Len(tb_minprob.Text) < 1 Or Not IsNumeric(tb_minprob.Text) Then
 			MsgBox("All variables must have a value")
 			Exit Sub
 		End If
@@ -260,7 +265,7 @@ FileOpenExit:
 		ndays = CShort(tb_ndays.Text)
 		mont = mon
 		day = 0
-		Do Until ndays <= 0
+		Do Until ndays <= 0 Or mont > 9
 			Select Case mont
 				Case 6, 9
 					ndays = ndays - 30

@@ -99,6 +99,11 @@ Friend Class frmTarEdit
 
             Line = LineInput(iFile)
             originaltext = originaltext & " " & Line
+
+            'Remove tabs within the line, before the trim and the double spaces they may leave.
+            While Line.IndexOf(ControlChars.Tab) <> -1
+                Line = Line.Replace(vbTab, " ")
+            End While
             Line = Trim(Line)
 
             'Remove double spaces within the line.
@@ -106,14 +111,9 @@ Friend Class frmTarEdit
                 Line = Line.Replace("  ", " ")
             End While
 
-            'Remove tabs within the line.
-            While Line.IndexOf(ControlChars.Tab) <> -1
-                Line = Line.Replace(vbTab, " ")
-            End While
-
-            'Splits up the line, up to 7 words
+            'Splits up the line into its words
             'Formats one line into a new row in the data table.
-            Dim ArryLines() As String = Split(Line, " ", 7)
+            Dim ArryLines() As String = Split(Line, " ")
             Dim iCount As Integer = ArryLines.Length
             ' Lines with fewer than four words are skipped, and Save rewrites the whole file, so
             ' such lines are dropped on save. The last three words are latitude, longitude and

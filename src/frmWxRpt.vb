@@ -71,14 +71,15 @@ Friend Class frmWxRpt
         Do While Not EOF(InitID)
             ' GetData
             string1 = LineInput(InitID)
+
+            ' Tabs become spaces first, so the trim and the collapse below take them too.
+            While string1.IndexOf(Convert.ToChar(9)) >= 0 'Checks for tabs
+                string1 = string1.Replace(Convert.ToChar(9), " ") 'Replaces Tab with a space
+            End While
             string1 = Trim(string1)
 
             While string1.IndexOf("  ") >= 0 'Checks for extra spaces (length>1)
                 string1 = string1.Replace("  ", " ") 'Replaces double spaces with a single space
-            End While
-
-            While string1.IndexOf(Convert.ToChar(9)) >= 0 'Checks for tabs
-                string1 = string1.Replace(Convert.ToChar(9), " ") 'Replaces Tab with a space
             End While
 
             ' Splitting stops at 16 pieces, so anything after the fifteenth field stays joined in

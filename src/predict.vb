@@ -213,9 +213,10 @@ Friend Class Predict
                 Dim _Temp As Integer = InStr(_FileData, "logfile") + 7
                 Dim logresponse As String
                 If _Temp > 7 Then
-                    ' Only the first two characters of the next ten, after trimming spaces,
-                    ' are compared. So "true" is read as "tr", and "on" as "on".
-                    logresponse = Trim(Trim(_FileData.Substring(_Temp, 10)).Substring(0, 2))
+                    ' Only the first two characters of the next ten (fewer at the end of the
+                    ' file), after trimming spaces, are compared, with a line break after a
+                    ' one-character value trimmed too. So "true" is read as "tr", and "on" as "on".
+                    logresponse = Strings.Left(Trim(Mid(_FileData, _Temp + 1, 10)), 2).Trim()
                     logoption = logresponse = "t" Or logresponse = "1" Or logresponse = "tr" Or logresponse = "on"
                 End If
                 FileClose(fileNumber)
@@ -760,13 +761,13 @@ Friend Class Predict
 
         fn = FreeFile()
         FileOpen(fn, gridname, OpenMode.Input)
-        ' Each header line is split at its first space into a key and a value. A value that is
-        ' not numeric is taken as 0.
+        ' Each header line is split at its first space or tab into a key and a value. A value
+        ' that is not numeric is taken as 0.
         While Not EOF(fn)
-            s = LineInput(fn)
+            s = Replace(LineInput(fn), vbTab, " ")
             snsv = InStr(s, " ")
             name = Trim(Mid(s, 1, snsv))
-            svalue = Trim(Mid(s, snsv))
+            svalue = Trim(Mid(s, snsv + 1))
             If IsNumeric(svalue) Then
                 value = CSng(svalue)
             Else

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
@@ -22,13 +23,16 @@ Public Class DialogTests
 
     <Fact>
     Public Sub ValuesAtRiskSavesAnEditedPlace()
-        File.WriteAllLines(Path.Combine(folder, "values.dat"), {"Cabin 66.23 -128.65 300", "Fire Tower  53.317 -132.767 450"})
+        ' A name of five words, and tabs beside spaces and beside each other.
+        File.WriteAllLines(Path.Combine(folder, "values.dat"), {"Cabin 66.23 -128.65 300", "Fire Tower  53.317 -132.767 450", vbTab & "Old Mill on the River" & vbTab & " 52.1" & vbTab & vbTab & "-120.5 610"})
         Dim form As New PFAS.frmTarEdit()
-        form.Show()
+        Using Workspace.AnswerDialogs()
+            form.Show()
+        End Using
         Dim places As DataTable = form.DataGrid1.DataSource
         places.Rows(1)("Elevation") = 500
         form.Save.PerformClick()
-        Assert.Equal({"Cabin 66.23 -128.65 300", "Fire Tower 53.317 -132.767 500"}, Lines(folder, "values.dat"))
+        Assert.Equal({"Cabin 66.23 -128.65 300", "Fire Tower 53.317 -132.767 500", "Old Mill on the River 52.1 -120.5 610"}, Lines(folder, "values.dat"))
     End Sub
 
     <Fact>
@@ -47,6 +51,43 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Public Sub OpenWorkspaceTurnsTheLogOnFromTheLogfileLine()
+        Dim main As New PFAS.Predict()
+        ' Cancelling the file dialog keeps the workspace that is open, which is read again.
+        For Each ending As String In {"Logfile 1", "Logfile t" & vbCrLf & "Diurnal EQ" & vbCrLf}
+            File.WriteAllText(Path.Combine(folder, "pfas.ini"), "DMCex 33" & vbCrLf & ending)
+            PFAS.logoption = False
+            Using Workspace.AnswerDialogs()
+                main.mi_open_workspace.PerformClick()
+            End Using
+            Assert.True(PFAS.logoption, ending)
+            Assert.True(main.mi_log_file.Enabled, ending)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub EditorsReadTheLinesAfterABlankOrOneWordLine()
+        ' Each file gets a blank line and a key with no value before the lines checked.
+        Dim added As New Dictionary(Of String, String) From {
+            {"ensemble.ini", "TEMP 9"}, {"pfas.ini", "DMCex 41"}, {"simb.ini", "YEAR 1999"}, {"risk.ini", "YEAR 1999"},
+            {"odbc.ini", "dsn other"}, {"beck.dat", "gammaW -9"}, {"wx.ini", "FFMC 77" & vbCrLf & "TEMP 9"}, {"fgm.ini", "YEAR 1999"}}
+        For Each pair As KeyValuePair(Of String, String) In added
+            File.AppendAllText(Path.Combine(folder, pair.Key), vbCrLf & "Logfile" & vbCrLf & pair.Value & vbCrLf)
+        Next
+        Dim ensemble As New PFAS.frmEnsembleEdit(), analysis As New PFAS.frmPfasEdit(), longRange As New PFAS.frmPmapEdit()
+        Dim threats As New PFAS.frmRiskEdit(), database As New PFAS.frmOdbcEdit(), diurnal As New PFAS.frmBeckEdit()
+        Dim weather As New PFAS.FrmWxCalc(), shortRange As New PFAS.frmFgmEdit()
+        Using Workspace.AnswerDialogs()
+            For Each form As Form In {ensemble, analysis, longRange, threats, database, diurnal, weather, shortRange}
+                form.Show()
+            Next
+        End Using
+        Assert.Equal({"9", "41", "1999", "1999", "other", "-9", "9", "1999", "77"},
+                     {ensemble.t.Text, analysis.Text1.Text, longRange.tb_year.Text, threats.tb_year.Text, database.t_database.Text,
+                      diurnal.gammaW.Text, weather.tb_temp.Text, shortRange.tb_year.Text, shortRange.tb_ffmc.Text})
+    End Sub
+
+    <Fact>
     Public Sub DatabaseParametersSavesAnEditedValue()
         Dim form As New PFAS.frmOdbcEdit()
         form.Show()
@@ -57,6 +98,17 @@ Public Class DialogTests
         Dim odbc As String() = Lines(folder, "odbc.ini")
         Assert.Equal(17, odbc.Length)
         Assert.Equal({"dsn WBNP", "tablename daily_weather", "idfield stn"}, odbc.Take(3))
+
+        ' An edit of the annual query alone is a change too, so the recalibration notice shows.
+        Dim again As New PFAS.frmOdbcEdit()
+        again.Show()
+        again.t_annual_query.Text = "where year = 2011"
+        Dim shown As New List(Of String)
+        Using Workspace.AnswerDialogs(shown)
+            again.b_save.PerformClick()
+        End Using
+        Assert.Equal({"OK"}, shown)
+        Assert.Equal("whereclause where year = 2011", Lines(folder, "odbc.ini")(15))
     End Sub
 
     <Fact>

@@ -33,7 +33,14 @@ Public Class RunTests
         PFAS.logoption = True
         Dim form As New PFAS.frmPmapEdit()
         form.Show()
-        form.b_run.PerformClick()
+        ' The longest run the dialog allows, from June 1, ends with September.
+        form.ddb_month.SelectedIndex = 1
+        form.tb_day.Text = "1"
+        form.tb_ndays.Text = "200"
+        Assert.Equal("123", form.tb_ndays.Text)
+        Using Workspace.AnswerDialogs()
+            form.b_run.PerformClick()
+        End Using
         WaitFor(folder, "long.log", "---Process complete")
         Dim pfin As String() = Lines(folder, "pfin.grd")
         Assert.Equal(Lines(folder, "fbp.grd").Take(6), pfin.Take(6))
@@ -49,11 +56,23 @@ Public Class RunTests
         PFAS.logoption = True
         Dim form As New PFAS.frmRiskEdit()
         form.Show()
-        form.ddb_month.SelectedIndex = 3
+        ' A probability that is only a point is refused before risk.ini is rewritten.
+        form.tb_minprob.Text = "."
+        Using Workspace.AnswerDialogs()
+            form.b_run.PerformClick()
+        End Using
+        Assert.Contains("MINPROB 0.3", Lines(folder, "risk.ini"))
+        form.tb_minprob.Text = "30"
+        ' The longest run the dialog allows, from June 1, ends with September.
+        form.ddb_month.SelectedIndex = 1
+        form.tb_day.Text = "1"
+        form.tb_ndays.Text = "200"
         form.tb_dmc.Text = "40"
-        form.b_run.PerformClick()
+        Using Workspace.AnswerDialogs()
+            form.b_run.PerformClick()
+        End Using
         WaitFor(folder, "risk.log", "---Process complete")
-        Assert.Equal({"YEAR 2011", "MONTH 8", "DAY 31", "NDAYS 1", "DMC 40", "MINPROB 0.3", "Direction Reverse", "Values values.dat"}, Lines(folder, "risk.ini"))
+        Assert.Equal({"YEAR 2011", "MONTH 6", "DAY 1", "NDAYS 123", "DMC 40", "MINPROB 0.3", "Direction Reverse", "Values values.dat"}, Lines(folder, "risk.ini"))
         Assert.Equal(Lines(folder, "risk.ini"), Lines(folder, "sim.ini"))
         Assert.Equal(Lines(folder, "fbp.grd").Take(6), Lines(folder, "pfin.grd").Take(6))
     End Sub
@@ -118,14 +137,16 @@ Public Class RunTests
 
     <Fact>
     Public Sub HourlyDataTableShowsTheRunsHourlyWeather()
-        File.WriteAllLines(Path.Combine(folder, "FFMCt.dat"), {"Jul 31 2011 0000 24 70 12 144 0 87", "Jul 31 2011 0100 25.04 68 12 144 0 87.5"})
+        ' The last line starts with a tab and has a tab beside a space.
+        File.WriteAllLines(Path.Combine(folder, "FFMCt.dat"), {"Jul 31 2011 0000 24 70 12 144 0 87", "Jul 31 2011 0100 25.04 68 12 144 0 87.5", vbTab & "Jul 31 2011 0200" & vbTab & " 26 66 12 144 0 88"})
         Using Workspace.AnswerDialogs()
             main.mi_hourly_data.PerformClick()
         End Using
         Dim hours As DataTable = PFAS.frmWxRpt.DefInstance.DataGrid1.DataSource
-        Assert.Equal(2, hours.Rows.Count)
+        Assert.Equal(3, hours.Rows.Count)
         Assert.Equal("25", hours.Rows(1)("Temp"))
         Assert.Equal("87.5", hours.Rows(1)("FFMC"))
+        Assert.Equal({"Jul", "26", "88"}, {hours.Rows(2)("Month"), hours.Rows(2)("Temp"), hours.Rows(2)("FFMC")})
     End Sub
 
     <Fact>
@@ -136,6 +157,14 @@ Public Class RunTests
         Assert.Equal(folder & "\elev.gif", main.PictureBox1.Tag)
         Assert.Equal("0.5 40", main.l_scalebar.Tag)
         ' Cell size, no rotation, the negative cell size, then the centre of the upper-left cell.
+        Assert.Equal({"0.5", "0.0", "0.0", "-0.5", "-129.75", "64.75"}, Lines(folder, "elev.gfw"))
+
+        ' A header with a tab between key and value reads the same.
+        TabbedHeader(folder, "elev.grd")
+        File.Delete(Path.Combine(folder, "elev.gif"))
+        Using Workspace.AnswerDialogs()
+            PFAS.PlotMap("elev")
+        End Using
         Assert.Equal({"0.5", "0.0", "0.0", "-0.5", "-129.75", "64.75"}, Lines(folder, "elev.gfw"))
     End Sub
 
@@ -149,6 +178,10 @@ Public Class RunTests
         Assert.Equal(New Size(7, 5), main.PictureBox1.Image.Size)
         Assert.Equal("Nothing", main.l_scalebar.Tag)
         Assert.False(File.Exists(Path.Combine(folder, "pfin.gfw")))
+        ' The scale bar then reads the grid's header, here with a tab between key and value.
+        TabbedHeader(folder, "pfin.grd")
+        main.cm_scalebar.PerformClick()
+        Assert.Equal("0.5 40", main.l_scalebar.Tag)
     End Sub
 
     <Fact>

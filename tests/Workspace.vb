@@ -68,6 +68,13 @@ Module Workspace
         IO.File.WriteAllLines(Path.Combine(folder, name), lines)
     End Sub
 
+    ''' <summary>
+    ''' Puts a tab in place of the space between key and value in the six header lines of a grid.
+    ''' </summary>
+    Sub TabbedHeader(ByVal folder As String, ByVal name As String)
+        IO.File.WriteAllLines(Path.Combine(folder, name), Lines(folder, name).Select(Function(line, row) If(row < 6, line.Replace(" ", vbTab), line)).ToArray())
+    End Sub
+
     Function Lines(ByVal folder As String, ByVal name As String) As String()
         Return File.ReadAllLines(Path.Combine(folder, name))
     End Function
