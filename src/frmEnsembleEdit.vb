@@ -52,7 +52,7 @@ Friend Class frmEnsembleEdit
 
     Private Sub frmEnsembleEdit_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         On Error GoTo ErrorHandler
-        Dim Item_Renamed As String
+        Dim InLine As String
         Dim ErrMessage As String
         Dim temp As String
         Dim Temp2() As Integer
@@ -72,12 +72,12 @@ Friend Class frmEnsembleEdit
 
         Do Until EOF(FF)
 
-            Item_Renamed = LineInput(FF)
-            position = InStr(Item_Renamed, " ")
-            temp = Trim(Mid(Item_Renamed, 1, position))
+            InLine = LineInput(FF)
+            position = InStr(InLine, " ")
+            temp = Trim(Mid(InLine, 1, position))
             ' The space after the key stays in this slice and Trim drops it: "TEMP 1.5" gives
             ' position 5, key "TEMP", value "1.5".
-            TempStr = Trim(Mid(Item_Renamed, position + 1))
+            TempStr = Trim(Mid(InLine, position + 1))
             If IsNumeric(TempStr) Then
                 TempData2 = TempStr
             Else

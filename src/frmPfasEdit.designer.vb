@@ -39,7 +39,7 @@ Partial Class frmPfasEdit
 	Public WithEvents Frame1 As System.Windows.Forms.GroupBox
 	Public WithEvents Text4 As System.Windows.Forms.TextBox
 	Public WithEvents Text5 As System.Windows.Forms.TextBox
-	Public WithEvents Exit_Renamed As System.Windows.Forms.Button
+	Public WithEvents Cancel As System.Windows.Forms.Button
 	Public WithEvents Save As System.Windows.Forms.Button
 	Public WithEvents Text3 As System.Windows.Forms.TextBox
 	Public WithEvents Text2 As System.Windows.Forms.TextBox
@@ -63,7 +63,7 @@ Partial Class frmPfasEdit
 		Me.Frame1 = New System.Windows.Forms.GroupBox
 		Me.Text4 = New System.Windows.Forms.TextBox
 		Me.Text5 = New System.Windows.Forms.TextBox
-		Me.Exit_Renamed = New System.Windows.Forms.Button
+		Me.Cancel = New System.Windows.Forms.Button
 		Me.Save = New System.Windows.Forms.Button
 		Me.Text3 = New System.Windows.Forms.TextBox
 		Me.Text2 = New System.Windows.Forms.TextBox
@@ -176,18 +176,18 @@ Partial Class frmPfasEdit
 		Me.Text5.TabIndex = 5
 		Me.Text5.Text = ""
 		'
-		'Exit_Renamed
+		'Cancel
 		'
-		Me.Exit_Renamed.BackColor = System.Drawing.SystemColors.Control
-		Me.Exit_Renamed.Cursor = System.Windows.Forms.Cursors.Default
-		Me.Exit_Renamed.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.Exit_Renamed.ForeColor = System.Drawing.SystemColors.ControlText
-		Me.Exit_Renamed.Location = New System.Drawing.Point(124, 344)
-		Me.Exit_Renamed.Name = "Exit_Renamed"
-		Me.Exit_Renamed.RightToLeft = System.Windows.Forms.RightToLeft.No
-		Me.Exit_Renamed.Size = New System.Drawing.Size(76, 24)
-		Me.Exit_Renamed.TabIndex = 16
-		Me.Exit_Renamed.Text = "&Cancel"
+		Me.Cancel.BackColor = System.Drawing.SystemColors.Control
+		Me.Cancel.Cursor = System.Windows.Forms.Cursors.Default
+		Me.Cancel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+		Me.Cancel.ForeColor = System.Drawing.SystemColors.ControlText
+		Me.Cancel.Location = New System.Drawing.Point(124, 344)
+		Me.Cancel.Name = "Cancel"
+		Me.Cancel.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.Cancel.Size = New System.Drawing.Size(76, 24)
+		Me.Cancel.TabIndex = 16
+		Me.Cancel.Text = "&Cancel"
 		'
 		'Save
 		'
@@ -344,7 +344,7 @@ Partial Class frmPfasEdit
 		Me.Controls.Add(Me.Text3)
 		Me.Controls.Add(Me.Text2)
 		Me.Controls.Add(Me.Text1)
-		Me.Controls.Add(Me.Exit_Renamed)
+		Me.Controls.Add(Me.Cancel)
 		Me.Controls.Add(Me.Save)
 		Me.Controls.Add(Me.Label4)
 		Me.Controls.Add(Me.Label3)

@@ -134,7 +134,7 @@ LeaveFast:
 		
 	End Sub
 	
-	Private Sub Exit_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Exit_Renamed.Click
+	Private Sub Cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Cancel.Click
 		
 		' Clearing the flag means a cancelled edit never triggers the recalculation notice.
 		DataFlag = 0

@@ -30,7 +30,7 @@ Partial Class pfashelp
 	'Required by the Windows Form Designer
 	Private components As System.ComponentModel.IContainer
 	Public ToolTip1 As System.Windows.Forms.ToolTip
-	Public WithEvents Close_Renamed As System.Windows.Forms.Button
+	Public WithEvents b_close As System.Windows.Forms.Button
 	Public WithEvents Label2 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
 	Friend WithEvents Label1 As System.Windows.Forms.Label
 	Friend WithEvents Label3 As System.Windows.Forms.Label
@@ -45,7 +45,7 @@ Partial Class pfashelp
         Me.components = New System.ComponentModel.Container
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(pfashelp))
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
-        Me.Close_Renamed = New System.Windows.Forms.Button
+        Me.b_close = New System.Windows.Forms.Button
         Me.Label2 = New Microsoft.VisualBasic.Compatibility.VB6.LabelArray(Me.components)
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label3 = New System.Windows.Forms.Label
@@ -56,18 +56,18 @@ Partial Class pfashelp
         CType(Me.Label2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'Close_Renamed
+        'b_close
         '
-        Me.Close_Renamed.BackColor = System.Drawing.SystemColors.Control
-        Me.Close_Renamed.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Close_Renamed.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Close_Renamed.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Close_Renamed.Location = New System.Drawing.Point(264, 200)
-        Me.Close_Renamed.Name = "Close_Renamed"
-        Me.Close_Renamed.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Close_Renamed.Size = New System.Drawing.Size(81, 33)
-        Me.Close_Renamed.TabIndex = 6
-        Me.Close_Renamed.Text = "&Close"
+        Me.b_close.BackColor = System.Drawing.SystemColors.Control
+        Me.b_close.Cursor = System.Windows.Forms.Cursors.Default
+        Me.b_close.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.b_close.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.b_close.Location = New System.Drawing.Point(264, 200)
+        Me.b_close.Name = "b_close"
+        Me.b_close.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.b_close.Size = New System.Drawing.Size(81, 33)
+        Me.b_close.TabIndex = 6
+        Me.b_close.Text = "&Close"
         '
         'Label1
         '
@@ -137,7 +137,7 @@ Partial Class pfashelp
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Close_Renamed)
+        Me.Controls.Add(Me.b_close)
         Me.Cursor = System.Windows.Forms.Cursors.Default
         Me.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow

@@ -22,7 +22,7 @@ Friend Class pfashelp
     End Property
 #End Region
 
-    Private Sub Close_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Close_Renamed.Click
+    Private Sub b_close_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles b_close.Click
         Me.Close()
 
     End Sub

@@ -56,7 +56,7 @@ Friend Class Predict
         End If
     End Sub
     '*********************************************************************************
-    Sub EXIT_Renamed_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mi_exit.Click
+    Sub EXIT_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mi_exit.Click
         ' End stops the process after Close, even if other forms are still open.
         Me.Close()
         End
