@@ -45,7 +45,7 @@ Friend Class frmOdbcEdit
 		InitializeComponent()
 	End Sub
 #End Region 
-	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles b_save.Click
+	Private Sub b_save_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles b_save.Click
 		On Error GoTo ErrorHandler
 		
 		Dim control As System.Windows.Forms.Control
@@ -116,7 +116,7 @@ ErrorHandler:
 		Resume
 	End Sub
 	
-	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles b_cancel.Click
+	Private Sub b_cancel_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles b_cancel.Click
 		' This clears the change flag set by the TextChanged handlers, since nothing is written on
 		' cancel.
 		DataFlag = 0
@@ -208,7 +208,7 @@ ErrorHandler:
 		Resume
 	End Sub
 	
-	Private Sub Text1_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles t_database.TextChanged
+	Private Sub t_database_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles t_database.TextChanged
 		DataFlag = 1
 	End Sub
 	
@@ -236,15 +236,15 @@ ErrorHandler:
 		DataFlag = 1
 	End Sub
 	
-	Private Sub Text14_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles t_date.TextChanged
+	Private Sub t_date_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles t_date.TextChanged
 		DataFlag = 1
 	End Sub
 	
-	Private Sub Text15_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles t_annual_query.TextChanged
+	Private Sub t_annual_query_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles t_annual_query.TextChanged
 		DataFlag = 1
 	End Sub
 	
-	Private Sub Text2_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles t_table.TextChanged
+	Private Sub t_table_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles t_table.TextChanged
 		DataFlag = 1
 	End Sub
 	

@@ -403,7 +403,7 @@ Friend Class Predict
     End Sub
 
     '********************************************************************************************
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
+    Private Sub PictureBox1_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox1.MouseDown
         ' "Nothing" in the tag marks that no map is shown, so clicks on the placeholder do
         ' nothing.
         If PictureBox1.Tag = "Nothing" Then
