@@ -53,14 +53,14 @@ Module Module1
         Dim pexexe As String, pspexe As String
         Dim pathfile As String
         Dim outline As String
-        Dim pexdpath As String
+        Dim runlog As String
         Dim fileno As Integer
         Dim retval As Integer
 
         outline = ""
         pexexe = binpath & "\pex.exe"
         pspexe = binpath & "\psp.exe"
-        pexdpath = FoldPath & "\calibrate.log"
+        runlog = FoldPath & "\calibrate.log"
         ' FileExists shows a message box for a missing tool, so the run stops with a notice and no
         ' script is written.
         If Not FileExists(pexexe) Then
@@ -71,7 +71,7 @@ Module Module1
         End If
         ' outline is appended to every tool command so that both stdout and stderr are added to
         ' the log. It stays empty when logging is off.
-        If logoption Then outline = " >> """ & pexdpath & """ 2>&1"
+        If logoption Then outline = " >> """ & runlog & """ 2>&1"
         fileno = FreeFile
         ' Every runner writes the same @.bat in FoldPath, so starting one run overwrites the
         ' script of the previous one.
@@ -80,24 +80,24 @@ Module Module1
         PrintLine(fileno, "@ECHO OFF")
         ' The first log line uses > to start a fresh log for this run; every later write appends
         ' with >>.
-        If logoption Then PrintLine(fileno, "date /t > """ & pexdpath & """")
-        If logoption Then PrintLine(fileno, "time /t >> """ & pexdpath & """")
+        If logoption Then PrintLine(fileno, "date /t > """ & runlog & """")
+        If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
         ' Without logging, an old log is removed so it is not taken for output of this run.
-        If Not logoption Then PrintLine(fileno, "if exist """ & pexdpath & """ del """ & pexdpath & """")
+        If Not logoption Then PrintLine(fileno, "if exist """ & runlog & """ del """ & runlog & """")
 
         'Run pex.exe
         PrintLine(fileno, "echo ---Running pex.exe")
-        If logoption Then PrintLine(fileno, "echo ---Starting pex.exe >> """ & pexdpath & """")
+        If logoption Then PrintLine(fileno, "echo ---Starting pex.exe >> """ & runlog & """")
         PrintLine(fileno, """" & pexexe & qsq & FoldPath & """" & outline)
-        If logoption Then PrintLine(fileno, "time /t >> """ & pexdpath & """")
+        If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
 
         'Run psp.exe
         PrintLine(fileno, "echo ---Running psp.exe")
-        If logoption Then PrintLine(fileno, "echo ---Starting psp.exe >> """ & pexdpath & """")
+        If logoption Then PrintLine(fileno, "echo ---Starting psp.exe >> """ & runlog & """")
         PrintLine(fileno, """" & pspexe & qsq & FoldPath & """" & outline)
-        If logoption Then PrintLine(fileno, "time /t >> """ & pexdpath & """")
+        If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
         PrintLine(fileno, "echo ---Process complete")
-        If logoption Then PrintLine(fileno, "echo ---Process complete >> """ & pexdpath & """")
+        If logoption Then PrintLine(fileno, "echo ---Process complete >> """ & runlog & """")
         PrintLine(fileno, "pause")
         FileClose(fileno)
         ' Shell does not wait here, so the method returns while the tools are still running. The
@@ -111,7 +111,7 @@ Module Module1
         Dim pathfile As String
         Dim outline As String
         Dim contour As String, ogr2ogr As String, grdproc As String, projfile As String
-        Dim longpath As String
+        Dim runlog As String
         Dim fileno As Integer
         Dim retval As Integer
 
@@ -124,7 +124,7 @@ Module Module1
         grdproc = binpath & "\grdproc.exe"
         projfile = FoldPath & "\fbp.prj"
 
-        longpath = FoldPath & "\long.log"
+        runlog = FoldPath & "\long.log"
         If Not FileExists(pspexe) Then
             Exit Sub
         End If
@@ -135,7 +135,7 @@ Module Module1
             Exit Sub
         End If
 
-        If logoption Then outline = " >> """ & longpath & """ 2>&1"
+        If logoption Then outline = " >> """ & runlog & """ 2>&1"
         ' IO.File.Delete does not fail when values.rpt is absent, but it throws if FoldPath itself
         ' does not exist.
         IO.File.Delete(FoldPath & "\" & "values.rpt")
@@ -156,27 +156,27 @@ Module Module1
 
         PrintLine(fileno, "if exist """ & FoldPath & "\values.rpt"" del """ & FoldPath & "\values.rpt" & """")
 
-        If logoption Then PrintLine(fileno, "date /t > """ & longpath & """")
-        If logoption Then PrintLine(fileno, "time /t >> """ & longpath & """")
-        If Not logoption Then PrintLine(fileno, "if exist """ & longpath & """ del """ & longpath & """")
+        If logoption Then PrintLine(fileno, "date /t > """ & runlog & """")
+        If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
+        If Not logoption Then PrintLine(fileno, "if exist """ & runlog & """ del """ & runlog & """")
 
         'Run pspgrid.exe
         PrintLine(fileno, "echo ---Running pspgrid.exe")
-        If logoption Then PrintLine(fileno, "echo ---Starting pspgrid.exe >> """ & longpath & """")
+        If logoption Then PrintLine(fileno, "echo ---Starting pspgrid.exe >> """ & runlog & """")
         PrintLine(fileno, """" & pspexe & qsq & FoldPath & """" & outline)
-        If logoption Then PrintLine(fileno, "time /t >> """ & longpath & """")
+        If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
 
         'Run pexgrid.exe
         PrintLine(fileno, "echo ---Running pexgrid.exe")
-        If logoption Then PrintLine(fileno, "echo ---Starting pexgrid.exe >> """ & longpath & """")
+        If logoption Then PrintLine(fileno, "echo ---Starting pexgrid.exe >> """ & runlog & """")
         PrintLine(fileno, """" & pexexe & qsq & FoldPath & """" & outline)
-        If logoption Then PrintLine(fileno, "time /t >> """ & longpath & """")
+        If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
 
         'Run pfingrid.exe
         PrintLine(fileno, "echo ---Running pfingrid.exe")
-        If logoption Then PrintLine(fileno, "echo ---Starting pfingrid.exe >> """ & longpath & """")
+        If logoption Then PrintLine(fileno, "echo ---Starting pfingrid.exe >> """ & runlog & """")
         PrintLine(fileno, """" & pfinexe & qsq & FoldPath & """" & outline)
-        If logoption Then PrintLine(fileno, "time /t >> """ & longpath & """")
+        If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
 
         ' Shape export needs both gdal_contour and grdproc. Without them the script ends after the
         ' grid calculators.
@@ -187,7 +187,7 @@ Module Module1
 
             'Run grdproc.exe
             PrintLine(fileno, "echo ---Exporting shape file")
-            If logoption Then PrintLine(fileno, "echo ---Exporting shape file >> """ & longpath & """")
+            If logoption Then PrintLine(fileno, "echo ---Exporting shape file >> """ & runlog & """")
             ' grdproc turns pfin.grd into the pfin.asc that gdal_contour reads next, so this step
             ' must come before the contour.
             PrintLine(fileno, """" & grdproc & qsq & FoldPath & "\pfin.grd""" & outline)
@@ -200,13 +200,13 @@ Module Module1
             ' -i 10 draws a contour every 10 units of the grid value and stores it in attribute
             ' pfin; -inodata skips cells that hold the nodata value.
             PrintLine(fileno, """" & contour & """ -a pfin -inodata -i 10 """ & FoldPath & "\pfin.asc"" """ & FoldPath & "\long.shp""" & outline)
-            If logoption Then PrintLine(fileno, "time /t >> """ & longpath & """")
+            If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
 
             'Convert shp to kml
             If IO.File.Exists(ogr2ogr) And IO.File.Exists(projfile) Then
                 PrintLine(fileno, "if not exist """ & FoldPath & "\long.shp"" goto end")
                 PrintLine(fileno, "echo ---Converting to KML")
-                If logoption Then PrintLine(fileno, "echo ---Converting to KML >> """ & longpath & """")
+                If logoption Then PrintLine(fileno, "echo ---Converting to KML >> """ & runlog & """")
                 ' The source projection comes from fbp.prj, and an existing long.prj is kept.
                 ' ogr2ogr needs it to reproject to geo.prj.
                 PrintLine(fileno, "if not exist """ & FoldPath & "\long.prj"" copy """ & projfile & qsq & FoldPath & "\long.prj""")
@@ -214,13 +214,13 @@ Module Module1
                 ' long.l.kml, which is then passed to kmlpoly.
                 PrintLine(fileno, """" & ogr2ogr & """ -f KML -nlt POLYGON -t_srs """ & binpath & "\geo.prj"" """ & FoldPath & "\long.l.kml"" """ & FoldPath & "\long.shp""" & outline)
                 PrintLine(fileno, """" & binpath & "\kmlpoly"" """ & FoldPath & "\long.l.kml""" & outline)
-                If logoption Then PrintLine(fileno, "time /t >> """ & longpath & """")
+                If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
             End If
         End If
 
         PrintLine(fileno, ":end")
         PrintLine(fileno, "echo ---Process complete")
-        If logoption Then PrintLine(fileno, "echo ---Process complete >> """ & longpath & """")
+        If logoption Then PrintLine(fileno, "echo ---Process complete >> """ & runlog & """")
         PrintLine(fileno, "pause")
         FileClose(fileno)
         retval = Shell(("""" & FoldPath & "\@.bat"""), AppWinStyle.NormalFocus, False)
@@ -228,40 +228,40 @@ Module Module1
     End Sub
 
     Public Sub RUNFGM(ByVal ensemble As Boolean)
-        Dim fbvar As String, prjvar As String
-        Dim ivar As String
-        Dim fgmexe As String, pspexe As String
+        Dim gridname As String, outname As String
+        Dim interval As String
+        Dim fgmexe As String, wxcalcexe As String
         Dim pathfile As String
         Dim outline As String
         Dim contour As String, ogr2ogr As String, projfile As String
         Dim runlog As String
         Dim fileno As Integer
         Dim retval As Integer
-        Dim disolve_field As String
+        Dim dissolve_field As String
 
         ' An ensemble run contours the pens grid every 10 units into ensemble.*. Otherwise the ign
         ' grid is contoured every 1 unit on attribute firebnd into short.*. The log file takes the
         ' same base name.
         If ensemble Then
-            fbvar = "pens"
-            prjvar = "ensemble"
-            disolve_field = "pens"
-            ivar = "10"
+            gridname = "pens"
+            outname = "ensemble"
+            dissolve_field = "pens"
+            interval = "10"
         Else
-            fbvar = "ign"
-            prjvar = "short"
-            disolve_field = "firebnd"
-            ivar = "1"
+            gridname = "ign"
+            outname = "short"
+            dissolve_field = "firebnd"
+            interval = "1"
         End If
 
-        runlog = FoldPath & "\" & prjvar & ".log"
+        runlog = FoldPath & "\" & outname & ".log"
 
-        pspexe = binpath & "\wxcalc.exe"
+        wxcalcexe = binpath & "\wxcalc.exe"
         fgmexe = binpath & "\fgmgrid.exe"
         contour = binpath & "\gdal_contour.exe"
         ogr2ogr = binpath & "\ogr2ogr.exe"
         projfile = FoldPath & "\fbp.prj"
-        If Not FileExists(pspexe) Then
+        If Not FileExists(wxcalcexe) Then
             Exit Sub
         End If
         If Not FileExists(fgmexe) Then
@@ -292,7 +292,7 @@ Module Module1
         'Run wxcalc.exe
         PrintLine(fileno, "echo ---Running wxcalc.exe")
         If logoption Then PrintLine(fileno, "echo ---Starting wxcalc.exe >> """ & runlog & """")
-        PrintLine(fileno, """" & pspexe & qsq & FoldPath & """" & outline)
+        PrintLine(fileno, """" & wxcalcexe & qsq & FoldPath & """" & outline)
         If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
 
         'Run fgmgrid.exe
@@ -303,28 +303,28 @@ Module Module1
 
         'Convert grd to shape
         If IO.File.Exists(contour) Then
-            PrintLine(fileno, "if not exist """ & FoldPath & "\" & fbvar & ".grd"" goto end")
+            PrintLine(fileno, "if not exist """ & FoldPath & "\" & gridname & ".grd"" goto end")
             PrintLine(fileno, "echo ---Exporting shape file")
             If logoption Then PrintLine(fileno, "echo ---Exporting shape file >> """ & runlog & """")
-            PrintLine(fileno, "if exist """ & FoldPath & "\" & prjvar & ".shp"" del """ & FoldPath & "\" & prjvar & ".s*""")
-            PrintLine(fileno, "if exist """ & FoldPath & "\" & prjvar & ".dbf"" del """ & FoldPath & "\" & prjvar & ".dbf""")
+            PrintLine(fileno, "if exist """ & FoldPath & "\" & outname & ".shp"" del """ & FoldPath & "\" & outname & ".s*""")
+            PrintLine(fileno, "if exist """ & FoldPath & "\" & outname & ".dbf"" del """ & FoldPath & "\" & outname & ".dbf""")
 
             'Run grdproc.exe
-            PrintLine(fileno, """" & binpath & "\grdproc"" """ & FoldPath & "\" & fbvar & ".grd""" & outline)
+            PrintLine(fileno, """" & binpath & "\grdproc"" """ & FoldPath & "\" & gridname & ".grd""" & outline)
 
 
             ' This reads the .asc that grdproc wrote from the grid of the same base name.
-            PrintLine(fileno, """" & contour & """ -a " & disolve_field & " -inodata -i " & ivar & " """ & FoldPath & "\" & fbvar & ".asc"" """ & FoldPath & "\" & prjvar & ".shp""" & outline)
+            PrintLine(fileno, """" & contour & """ -a " & dissolve_field & " -inodata -i " & interval & " """ & FoldPath & "\" & gridname & ".asc"" """ & FoldPath & "\" & outname & ".shp""" & outline)
             If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
 
             'Convert shp to kml
             If IO.File.Exists(ogr2ogr) And IO.File.Exists(projfile) Then
-                PrintLine(fileno, "if not exist """ & FoldPath & "\" & prjvar & ".shp"" goto end")
+                PrintLine(fileno, "if not exist """ & FoldPath & "\" & outname & ".shp"" goto end")
                 PrintLine(fileno, "echo ---Converting to KML")
                 If logoption Then PrintLine(fileno, "echo ---Converting to KML >> """ & runlog & """")
-                PrintLine(fileno, "if not exist """ & FoldPath & "\" & prjvar & ".prj"" copy """ & projfile & qsq & FoldPath & "\" & prjvar & ".prj""")
-                PrintLine(fileno, """" & ogr2ogr & """ -f KML -nlt POLYGON -t_srs """ & binpath & "\geo.prj"" """ & FoldPath & "\" & prjvar & ".l.kml"" """ & FoldPath & "\" & prjvar & ".shp""" & outline)
-                PrintLine(fileno, """" & binpath & "\kmlpoly"" """ & FoldPath & "\" & prjvar & ".l.kml""" & outline)
+                PrintLine(fileno, "if not exist """ & FoldPath & "\" & outname & ".prj"" copy """ & projfile & qsq & FoldPath & "\" & outname & ".prj""")
+                PrintLine(fileno, """" & ogr2ogr & """ -f KML -nlt POLYGON -t_srs """ & binpath & "\geo.prj"" """ & FoldPath & "\" & outname & ".l.kml"" """ & FoldPath & "\" & outname & ".shp""" & outline)
+                PrintLine(fileno, """" & binpath & "\kmlpoly"" """ & FoldPath & "\" & outname & ".l.kml""" & outline)
                 If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
             End If
         End If
@@ -342,13 +342,13 @@ Module Module1
         Dim pathfile As String
         Dim outline As String
         Dim contour As String, ogr2ogr As String, grdproc As String, projfile As String
-        Dim longpath As String
+        Dim runlog As String
         Dim fileno As Integer
         Dim retval As Integer
-        Dim affile As String
+        Dim simfile As String
 
         outline = ""
-        affile = FoldPath & "\sim.ini"
+        simfile = FoldPath & "\sim.ini"
         pspexe = binpath & "\pspgrid.exe"
         pexexe = binpath & "\pexgrid.exe"
         pfinexe = binpath & "\pfingrid.exe"
@@ -357,7 +357,7 @@ Module Module1
         grdproc = binpath & "\grdproc.exe"
         projfile = FoldPath & "\fbp.prj"
 
-        longpath = FoldPath & "\risk.log"
+        runlog = FoldPath & "\risk.log"
         If Not FileExists(pspexe) Then
             Exit Sub
         End If
@@ -368,11 +368,11 @@ Module Module1
             Exit Sub
         End If
         ' The run needs sim.ini in FoldPath; without it, it stops after a message box.
-        If Not FileExists(affile) Then
+        If Not FileExists(simfile) Then
             Exit Sub
         End If
 
-        If logoption Then outline = " >> """ & longpath & """ 2>&1"
+        If logoption Then outline = " >> """ & runlog & """ 2>&1"
 
         fileno = FreeFile
         pathfile = FoldPath & "\@.bat"
@@ -386,35 +386,35 @@ Module Module1
         PrintLine(fileno, "if exist """ & FoldPath & "\pfin.grd"" del """ & FoldPath & "\pfin.grd" & """")
         PrintLine(fileno, "if exist """ & FoldPath & "\stats.rpt"" del """ & FoldPath & "\stats.rpt" & """")
 
-        If logoption Then PrintLine(fileno, "date /t > """ & longpath & """")
-        If logoption Then PrintLine(fileno, "time /t >> """ & longpath & """")
-        If Not logoption Then PrintLine(fileno, "if exist """ & longpath & """ del """ & longpath & """")
+        If logoption Then PrintLine(fileno, "date /t > """ & runlog & """")
+        If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
+        If Not logoption Then PrintLine(fileno, "if exist """ & runlog & """ del """ & runlog & """")
 
         'Run pexgrid.exe
         PrintLine(fileno, "echo ---Running pexgrid.exe")
         ' Here pexgrid runs before pspgrid, the reverse of the order in RUNPMAP.
-        If logoption Then PrintLine(fileno, "echo ---Starting pexgrid.exe >> """ & longpath & """")
+        If logoption Then PrintLine(fileno, "echo ---Starting pexgrid.exe >> """ & runlog & """")
         PrintLine(fileno, """" & pexexe & qsq & FoldPath & """" & outline)
-        If logoption Then PrintLine(fileno, "time /t >> """ & longpath & """")
+        If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
 
         'Run pspgrid.exe
         PrintLine(fileno, "echo ---Running pspgrid.exe")
-        If logoption Then PrintLine(fileno, "echo ---Starting pspgrid.exe >> """ & longpath & """")
+        If logoption Then PrintLine(fileno, "echo ---Starting pspgrid.exe >> """ & runlog & """")
         PrintLine(fileno, """" & pspexe & qsq & FoldPath & """" & outline)
-        If logoption Then PrintLine(fileno, "time /t >> """ & longpath & """")
+        If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
 
         'Run pfingrid.exe
         PrintLine(fileno, "echo ---Running pfingrid.exe")
-        If logoption Then PrintLine(fileno, "echo ---Starting pfingrid.exe >> """ & longpath & """")
+        If logoption Then PrintLine(fileno, "echo ---Starting pfingrid.exe >> """ & runlog & """")
         PrintLine(fileno, """" & pfinexe & qsq & FoldPath & """" & outline)
-        If logoption Then PrintLine(fileno, "time /t >> """ & longpath & """")
+        If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
 
         If IO.File.Exists(contour) And IO.File.Exists(grdproc) Then
             PrintLine(fileno, "if not exist """ & FoldPath & "\pfin.grd"" goto end")
 
             'Run grdproc.exe
             PrintLine(fileno, "echo ---Exporting shape file")
-            If logoption Then PrintLine(fileno, "echo ---Exporting shape file >> """ & longpath & """")
+            If logoption Then PrintLine(fileno, "echo ---Exporting shape file >> """ & runlog & """")
             PrintLine(fileno, """" & binpath & "\grdproc"" """ & FoldPath & "\pfin.grd""" & outline)
 
             'Contour Pfin grid to shape
@@ -423,23 +423,23 @@ Module Module1
             ' This is the same contouring as in RUNPMAP on pfin.asc, but the output goes to risk.*
             ' with the attribute named prisk.
             PrintLine(fileno, """" & contour & """ -a prisk -inodata -i 10 """ & FoldPath & "\pfin.asc"" """ & FoldPath & "\risk.shp""" & outline)
-            If logoption Then PrintLine(fileno, "time /t >> """ & longpath & """")
+            If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
 
             'Convert shp to kml
             If IO.File.Exists(ogr2ogr) And IO.File.Exists(projfile) Then
                 PrintLine(fileno, "if not exist """ & FoldPath & "\risk.shp"" goto end")
                 PrintLine(fileno, "echo ---Converting to KML")
-                If logoption Then PrintLine(fileno, "echo ---Converting to KML >> """ & longpath & """")
+                If logoption Then PrintLine(fileno, "echo ---Converting to KML >> """ & runlog & """")
                 PrintLine(fileno, "if not exist """ & FoldPath & "\risk.prj"" copy """ & projfile & qsq & FoldPath & "\risk.prj""")
                 PrintLine(fileno, """" & ogr2ogr & """ -f KML -nlt POLYGON -t_srs """ & binpath & "\geo.prj"" """ & FoldPath & "\risk.l.kml"" """ & FoldPath & "\risk.shp""" & outline)
                 PrintLine(fileno, """" & binpath & "\kmlpoly"" """ & FoldPath & "\risk.l.kml""" & outline)
-                If logoption Then PrintLine(fileno, "time /t >> """ & longpath & """")
+                If logoption Then PrintLine(fileno, "time /t >> """ & runlog & """")
             End If
         End If
 
         PrintLine(fileno, ":end")
         PrintLine(fileno, "echo ---Process complete")
-        If logoption Then PrintLine(fileno, "echo ---Process complete >> """ & longpath & """")
+        If logoption Then PrintLine(fileno, "echo ---Process complete >> """ & runlog & """")
         PrintLine(fileno, "pause")
         FileClose(fileno)
         retval = Shell(("""" & FoldPath & "\@.bat"""), AppWinStyle.NormalFocus)
