@@ -447,7 +447,7 @@ Module Module1
     End Sub
 
     Public Sub PlotMap(ByRef filename As String)
-        Dim txtline As String, ivar As String, ans As String
+        Dim txtline As String, ispace As Integer, ans As String
         Dim pplot As String, gifname As String
         Dim pathfile As String
         Dim gridfile, gfwfile As String
@@ -498,9 +498,9 @@ Module Module1
                 txtline = Replace(LineInput(fileno), vbTab, " ")
                 ' InStr gives the 1-based position of the first space. Text before it is the key
                 ' and the rest is the value; a line with no space has an empty key.
-                ivar = InStr(txtline, " ")
-                varname = Trim(Mid(txtline, 1, ivar))
-                xstring = Trim(Mid(txtline, ivar + 1))
+                ispace = InStr(txtline, " ")
+                varname = Trim(Mid(txtline, 1, ispace))
+                xstring = Trim(Mid(txtline, ispace + 1))
                 If IsNumeric(xstring) Then
                     ans = xstring
                 Else

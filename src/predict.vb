@@ -732,7 +732,7 @@ Friend Class Predict
         Dim units As String
         Dim lab As Single
         Dim s As String
-        Dim snsv As Integer
+        Dim ispace As Integer
         Dim bar As Single
         Dim barwidth As Integer = 168   'Pixels
         Dim scalelist() As String
@@ -765,9 +765,9 @@ Friend Class Predict
         ' that is not numeric is taken as 0.
         While Not EOF(fn)
             s = Replace(LineInput(fn), vbTab, " ")
-            snsv = InStr(s, " ")
-            name = Trim(Mid(s, 1, snsv))
-            svalue = Trim(Mid(s, snsv + 1))
+            ispace = InStr(s, " ")
+            name = Trim(Mid(s, 1, ispace))
+            svalue = Trim(Mid(s, ispace + 1))
             If IsNumeric(svalue) Then
                 value = CSng(svalue)
             Else
