@@ -305,11 +305,11 @@ Friend Class Predict
             PrintLine(file, "echo Estimating threat to values at risk...")
             ' This uses the same batch scheme as the statistics report, with the workspace
             ' folder as the only argument.
-            PrintLine(file, q & apath & qsq & FoldPath & """ > " & Chr(34) & aout & Chr(34))
+            PrintLine(file, q & apath & qsq & FoldPath & """ > " & q & aout & q)
             PrintLine(file, "if not exist " & q & aout & q & " (echo Unable to find " & q & aout & q & ")")
             PrintLine(file, "pause")
             FileClose(file)
-            retval = Shell(q & FoldPath & "\@.bat" & Chr(34), AppWinStyle.NormalFocus, True, 120000)
+            retval = Shell(q & FoldPath & "\@.bat" & q, AppWinStyle.NormalFocus, True, 120000)
         End If
 
         frm = New frmReport
@@ -378,13 +378,13 @@ Friend Class Predict
             FileOpen(file, FoldPath & "\@.bat", OpenMode.Output)
             PrintLine(file, "@ECHO OFF")
             PrintLine(file, "echo Calculating statistics...")
-            PrintLine(file, q & apath & qsq & ain & """ > " & Chr(34) & aout & Chr(34))
+            PrintLine(file, q & apath & qsq & ain & """ > " & q & aout & q)
             PrintLine(file, "if not exist " & q & aout & q & " (echo Unable to find " & q & aout & q & ")")
             ' The pause keeps the console open until a key is pressed. The Shell call waits on
             ' it for up to 120000 ms, two minutes.
             PrintLine(file, "pause")
             FileClose(file)
-            retval = Shell(q & FoldPath & "\@.bat" & Chr(34), AppWinStyle.NormalFocus, True, 120000)
+            retval = Shell(q & FoldPath & "\@.bat" & q, AppWinStyle.NormalFocus, True, 120000)
         End If
 
         frm = New frmReport
@@ -849,8 +849,8 @@ CalcSize:
         If CStr(e.KeyChar) = "f" Then cm_fit_click("f", e)
         If CStr(e.KeyChar) = "s" Then cm_scalebar_click("s", e)
 
-        ' Character 27 is Esc, which clears the map.
-        If e.KeyChar = Convert.ToChar(27) Then cm_clear_click("c", e)
+        ' Esc clears the map.
+        If e.KeyChar = ChrW(Keys.Escape) Then cm_clear_click("c", e)
     End Sub
 
     '****************************************************************************************************
