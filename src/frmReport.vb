@@ -13,57 +13,57 @@ Public Class frmReport
 		Me.Close()
 	End Sub
 	Private Sub frmReport_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        Dim reply, ss As String
-        Dim rw, RowAry() As String
-        Dim nr, Fmd0 As Integer
+        Dim contents, title As String
+        Dim filepath, parts() As String
+        Dim nparts, fileno As Integer
 
         ' The caller must put the full file path in TextBox1.Tag before the form loads. If the
         ' load exits early, the designer's placeholder text stays in the box.
-        rw = TextBox1.Tag
-        If Not File.Exists(rw) Then
-            MsgBox("Unable to find " & rw)
+        filepath = TextBox1.Tag
+        If Not File.Exists(filepath) Then
+            MsgBox("Unable to find " & filepath)
             Exit Sub
         End If
-        RowAry = Split(rw, "\")
-        nr = RowAry.Length
-        If nr > 0 Then
-            ss = RowAry(nr - 1)
+        parts = Split(filepath, "\")
+        nparts = parts.Length
+        If nparts > 0 Then
+            title = parts(nparts - 1)
             ' These names are matched exactly. Any other file keeps its bare file name as the
             ' window title.
-            If ss = "short.log" Then
-                ss = "Short range model log file (short.log)"
-            ElseIf ss = "long.log" Then
-                ss = "Long range model log file (long.log)"
-            ElseIf ss = "ensemble.log" Then
-                ss = "Short range ensemble log file (ensemble.log)"
-            ElseIf ss = "risk.log" Then
-                ss = "Long range risk log file (risk.log)"
-            ElseIf ss = "recalibrate.log" Then
-                ss = "Recalibration log file (recalibrate.log)"
-            ElseIf ss = "stats.rpt" Then
-                ss = "Long range model statistics (stats.rpt)"
-            ElseIf ss = "values.rpt" Then
-                ss = "Values at risk report (values.rpt)"
+            If title = "short.log" Then
+                title = "Short range model log file (short.log)"
+            ElseIf title = "long.log" Then
+                title = "Long range model log file (long.log)"
+            ElseIf title = "ensemble.log" Then
+                title = "Short range ensemble log file (ensemble.log)"
+            ElseIf title = "risk.log" Then
+                title = "Long range risk log file (risk.log)"
+            ElseIf title = "recalibrate.log" Then
+                title = "Recalibration log file (recalibrate.log)"
+            ElseIf title = "stats.rpt" Then
+                title = "Long range model statistics (stats.rpt)"
+            ElseIf title = "values.rpt" Then
+                title = "Values at risk report (values.rpt)"
             End If
         Else
-            ss = rw
+            title = filepath
         End If
-        Me.Text = ss
-        Fmd0 = FreeFile()
+        Me.Text = title
+        fileno = FreeFile()
         Try
             ' LockWrite lets other readers share the file but blocks writes while it is open.
-            FileOpen(Fmd0, rw, OpenMode.Input, OpenAccess.Read, OpenShare.LockWrite)
-        Catch eRPT As Exception
-            MsgBox(eRPT.Message & vbCr & "Unable to open log file")
+            FileOpen(fileno, filepath, OpenMode.Input, OpenAccess.Read, OpenShare.LockWrite)
+        Catch ex As Exception
+            MsgBox(ex.Message & vbCr & "Unable to open log file")
             Exit Sub
         End Try
         ' The whole file is read in one call, to its end: a file with multi-byte characters holds
         ' fewer characters than bytes. The file is closed even when the read fails.
         Try
-            reply = File.ReadAllText(rw, System.Text.Encoding.Default)
-            Me.TextBox1.Text = reply
+            contents = File.ReadAllText(filepath, System.Text.Encoding.Default)
+            Me.TextBox1.Text = contents
         Finally
-            FileClose(Fmd0)
+            FileClose(fileno)
         End Try
     End Sub
 End Class
