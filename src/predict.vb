@@ -22,10 +22,9 @@ Friend Class Predict
     '*********************************************************************************
     Protected Overrides Sub OnResize(ByVal e As System.EventArgs)
         MyBase.OnResize(e)
-        Dim sender As Object
         ' The scale bar depends on the displayed picture width, so it is recomputed on every
         ' resize while shown.
-        If l_scalebar.Visible Then cm_scalebar_click(sender, e)
+        If l_scalebar.Visible Then cm_scalebar_click(Me, e)
     End Sub
     '*********************************************************************************
     Sub cfb_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mi_cfb.Click
