@@ -97,7 +97,7 @@ Do While Not EOF(i)  'Read records until end of file is reached
     ' A line with no space gives 0 here, so its key is empty and the line is skipped.
     InitVal1 = InStr(s, " ")  'Find space in record
     Param = Trim(Mid(s, 1, InitVal1))  'Chop first part of record - parameter name
-    InitVal2 = Trim(Mid(s, InitVal1 + 1))  'Chop first part of record - parameter value
+    InitVal2 = Trim(Mid(s, InitVal1 + 1))  'Chop rest of record - parameter value
     ' Init keeps only numeric values. Word values such as ON or FILE are read again from the raw
     ' line with Mid(s, InitVal1).
     If IsNumeric(InitVal2) Then
@@ -206,7 +206,7 @@ Do While Not EOF(i)  'Read records until end of file is reached
     s = LineInput(i)
     InitVal1 = InStr(s, " ")  'Find space in record
     Param = Trim(Mid(s, 1, InitVal1))  'Chop first part of record - parameter name
-    InitVal2 = Trim(Mid(s, InitVal1 + 1))  'Chop first part of record - parameter value
+    InitVal2 = Trim(Mid(s, InitVal1 + 1))  'Chop rest of record - parameter value
     If IsNumeric(InitVal2) Then
         Init = InitVal2
     Else
@@ -276,12 +276,12 @@ End Sub
 Dim errmesg As String = ": value missing or out of range"
 Dim n As Integer
 Dim s As String
-Dim montds As Short
-Dim yws, temps, txs, tns, hums, wds, wxmax, wxmin As String
-Dim tworx1 As String
-Dim dummy As String
-Dim InitVal1 As Integer
+Dim month As Short
+Dim wss, temps, txs, tns, hums, wds, wxmax, wxmin As String
+Dim Init As String
 Dim InitVal2 As String
+Dim InitVal1 As Integer
+Dim Param As String
 
 On Error GoTo ErrHandler
 
@@ -372,39 +372,39 @@ FileOpen(n, InitFile, OpenMode.Input)
 Do While Not EOF(n)
     s = LineInput(n)
     InitVal1 = InStr(s, " ")  'Find space in record
-    ' Here InitVal2 holds the key name and dummy holds the value. tworx1 is the value if it is
+    ' Here Param holds the key name and InitVal2 holds the value. Init is the value if it is
     ' numeric, otherwise "0".
-    InitVal2 = Trim(Mid(s, 1, InitVal1))  'Chop first part of record - parameter name
-    dummy = Trim(Mid(s, InitVal1 + 1))  'Chop first part of record - parameter value
-    If IsNumeric(dummy) Then
-        tworx1 = dummy
+    Param = Trim(Mid(s, 1, InitVal1))  'Chop first part of record - parameter name
+    InitVal2 = Trim(Mid(s, InitVal1 + 1))  'Chop rest of record - parameter value
+    If IsNumeric(InitVal2) Then
+        Init = InitVal2
     Else
-        tworx1 = "0"
+        Init = "0"
     End If
-    Select Case UCase(InitVal2)
+    Select Case UCase(Param)
         Case "T", "TEMP"
-            temps = dummy
+            temps = InitVal2
             If Not IsNumeric(temps) Then temps = "20"
         Case "RH", "HUM"
-            hums = dummy
+            hums = InitVal2
             If Not IsNumeric(hums) Then hums = "50"
         Case "W", "WS"
-            yws = tworx1
+            wss = Init
         Case "DIR", "WD", "WDIR"
-            wds = tworx1
+            wds = Init
         Case "TX", "TMAX", "MAXT", "MAXTEMP"
-            txs = tworx1
+            txs = Init
         Case "TN", "TMIN", "MINT", "MINTEMP"
-            tns = tworx1
+            tns = Init
         Case "WX", "WMAX", "WSMAX", "MAXWS"
-            wxmax = tworx1
+            wxmax = Init
             ' WMax is compared with the WS value read earlier in the file. A WMax below WS becomes
             ' 1.1 x WS, for example WS 20 and WMax 15 gives 22.
-            If CSng(wxmax) < CSng(yws) Then wxmax = 1.1 * CSng(yws)
+            If CSng(wxmax) < CSng(wss) Then wxmax = 1.1 * CSng(wss)
         Case "WN", "WMIN", "WSMIN", "MINWS"
-            wxmin = tworx1
+            wxmin = Init
             ' A WMin above WS becomes half of WS, for example WS 20 and WMin 25 gives 10.
-            If CSng(wxmin) > CSng(yws) Then wxmin = 0.5 * CSng(yws)
+            If CSng(wxmin) > CSng(wss) Then wxmin = 0.5 * CSng(wss)
     End Select
 Loop
 FileClose(n)
@@ -420,13 +420,13 @@ If b_trim_units.Text = "km" Then  'User had changed over to km for input
     tb_trim_mapext.Text = CSng(tb_trim_mapext.Text) * 1000
 End If
 ' This is the inverse of the load mapping. For example, July is index 2, so 2 + 5 = 7.
-montds = CShort(ddb_month.SelectedIndex + 5)  'get current month setting on form.  May = 5
+month = CShort(ddb_month.SelectedIndex + 5)  'get current month setting on form.  May = 5
 InitFile = FoldPath & "\fgm.ini"
 n = FreeFile()
 ' Output mode truncates fgm.ini, so only the keys written below survive.
 FileOpen(n, InitFile, OpenMode.Output)
 PrintLine(n, "Year " & tb_year.Text)
-PrintLine(n, "Month " & montds)
+PrintLine(n, "Month " & month)
 PrintLine(n, "Day " & tb_day.Text)
 PrintLine(n, "Time " & tb_time.Text)
 PrintLine(n, "Lat " & tb_latitude.Text)
@@ -467,7 +467,7 @@ n = FreeFile()
 InitFile = FoldPath & "\wx.ini"
 FileOpen(n, InitFile, OpenMode.Output)
 PrintLine(n, "Year " & tb_year.Text)
-PrintLine(n, "Month " & montds)
+PrintLine(n, "Month " & month)
 PrintLine(n, "Day " & tb_day.Text)
 PrintLine(n, "NDays " & tb_ndays.Text)
 PrintLine(n, "Lat " & tb_latitude.Text)
@@ -477,7 +477,7 @@ PrintLine(n, "DMC " & tb_dmc.Text)
 PrintLine(n, "DC " & tb_dc.Text)
 PrintLine(n, "Temp " & temps)
 PrintLine(n, "Hum " & hums)
-PrintLine(n, "WS " & yws)
+PrintLine(n, "WS " & wss)
 PrintLine(n, "WD " & wds)
 PrintLine(n, "TMax " & txs)
 PrintLine(n, "TMin " & tns)
