@@ -76,7 +76,7 @@ Partial Friend Class frmClimEdit
         InitFile = FoldPath & "\" & "climate.dat"
         CheckFile = FileExists(InitFile, 1)
         If CheckFile = False Then
-            CheckFiles((InitFile))
+            CheckFiles(InitFile)
         End If
 
 

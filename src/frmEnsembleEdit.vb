@@ -54,16 +54,15 @@ Friend Class frmEnsembleEdit
         On Error GoTo ErrorHandler
         Dim InLine As String
         Dim ErrMessage As String
-        Dim temp As String
-        Dim Temp2() As Integer
+        Dim setting As String
         Dim position As Integer
-        Dim TempStr As String
-        Dim TempData2 As String
+        Dim value As String
+        Dim numvalue As String
 
         InitFile = FoldPath & "\ensemble.ini"
 
         If Not FileExists(InitFile, 1) Then
-            CheckFiles((InitFile))
+            CheckFiles(InitFile)
         End If
 
         Dim FF As Integer
@@ -74,38 +73,36 @@ Friend Class frmEnsembleEdit
 
             InLine = LineInput(FF)
             position = InStr(InLine, " ")
-            temp = Trim(Mid(InLine, 1, position))
+            setting = Trim(Mid(InLine, 1, position))
             ' The space after the key stays in this slice and Trim drops it: "TEMP 1.5" gives
             ' position 5, key "TEMP", value "1.5".
-            TempStr = Trim(Mid(InLine, position + 1))
-            If IsNumeric(TempStr) Then
-                TempData2 = TempStr
+            value = Trim(Mid(InLine, position + 1))
+            If IsNumeric(value) Then
+                numvalue = value
             Else
                 ' A non-numeric value shows as a blank box, so Run refuses to save until it is
                 ' filled in.
-                TempData2 = ""
+                numvalue = ""
             End If
 
 
             ' Keys match case-insensitively with aliases; unknown keys are skipped, and a repeated
             ' key keeps the last value.
-            Select Case UCase(temp)
+            Select Case UCase(setting)
 
                 Case "T", "TEMP"
-                    t.Text = TempData2
+                    t.Text = numvalue
                 Case "RH", "HUM"
-                    rh.Text = TempData2
+                    rh.Text = numvalue
                 Case "W", "WS", "WSPD", "WIND"
-                    ws.Text = TempData2
+                    ws.Text = numvalue
                 Case "DIR", "WD", "WDIR"
-                    wd.Text = TempData2
+                    wd.Text = numvalue
             End Select
 
         Loop
 
-        ReDim Temp2(0)
-        Temp2(0) = FF
-        FileClose(Temp2)
+        FileClose(FF)
 
         Exit Sub
 
@@ -123,7 +120,7 @@ ExitLoad:
 
     Private Sub RUN_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Run.Click
 
-        Dim position As Integer
+        Dim FF As Integer
         Dim err_message As String
         Dim msg As String = ": value missing or out of range"
 
@@ -155,19 +152,17 @@ ExitLoad:
             Exit Sub
         End If
 
-        position = FreeFile()
+        FF = FreeFile()
 
         InitFile = FoldPath & "\ensemble.ini"
         ' Output mode replaces the whole file; only these four keys are written back, under names
         ' Load accepts.
-        FileOpen(position, (InitFile), OpenMode.Output, OpenAccess.Default, OpenShare.Default)
-        PrintLine(position, "TEMP " & t.Text)
-        PrintLine(position, "HUM " & rh.Text)
-        PrintLine(position, "WS " & ws.Text)
-        PrintLine(position, "WD " & wd.Text)
-        Dim TempI(0) As Integer
-        TempI(0) = position
-        FileClose(TempI)
+        FileOpen(FF, InitFile, OpenMode.Output, OpenAccess.Default, OpenShare.Default)
+        PrintLine(FF, "TEMP " & t.Text)
+        PrintLine(FF, "HUM " & rh.Text)
+        PrintLine(FF, "WS " & ws.Text)
+        PrintLine(FF, "WD " & wd.Text)
+        FileClose(FF)
         Me.Close()
 
         Exit Sub
