@@ -129,7 +129,7 @@ ErrorHandler:
 		Dim tmpFileNum As Short
 		Dim FileLine As String
 		Dim StartPosition As Short
-		Dim Ucasage As String
+		Dim setting As String
 		Dim Values(25) As String
 		
 		CounterLoop = 0
@@ -147,46 +147,46 @@ ErrorHandler:
 			' The key is everything before the first space and the value is the trimmed rest. For
 			' example, "tablename wx daily" gives key "tablename" and value "wx daily".
 			StartPosition = InStr(FileLine, " ")
-			Ucasage = Trim(VB.Left(FileLine, StartPosition))
-			Dim LastParam As String
-			LastParam = Trim(Mid(FileLine, StartPosition + 1))
+			setting = Trim(VB.Left(FileLine, StartPosition))
+			Dim value As String
+			value = Trim(Mid(FileLine, StartPosition + 1))
 			' Keys match in any letter case. Unknown keys are ignored, and a repeated key leaves
 			' the last value in its box.
-			Select Case LCase(Ucasage)
+			Select Case LCase(setting)
 				Case "dsn"
-					t_database.Text = LastParam
+					t_database.Text = value
 				Case "tablename"
-					t_table.Text = LastParam
+					t_table.Text = value
 				Case "idfield"
-					t_station_id.Text = LastParam
+					t_station_id.Text = value
 				Case "tempfield"
-					Text3.Text = LastParam
+					Text3.Text = value
 				Case "rhfield"
-					Text4.Text = LastParam
+					Text4.Text = value
 				Case "wsfield"
-					Text5.Text = LastParam
+					Text5.Text = value
 				Case "wdfield"
-					Text6.Text = LastParam
+					Text6.Text = value
 				Case "precipfield"
-					Text7.Text = LastParam
+					Text7.Text = value
 				Case "ffmcfield"
-					Text8.Text = LastParam
+					Text8.Text = value
 				Case "dmcfield"
-					Text9.Text = LastParam
+					Text9.Text = value
 				Case "dcfield"
-					Text10.Text = LastParam
+					Text10.Text = value
 				Case "isifield"
-					Text11.Text = LastParam
+					Text11.Text = value
 				Case "buifield"
-					Text12.Text = LastParam
+					Text12.Text = value
 				Case "fwifield"
-					Text13.Text = LastParam
+					Text13.Text = value
 				Case "datefield"
-					t_date.Text = LastParam
+					t_date.Text = value
 				Case "whereclause"
-					t_annual_query.Text = LastParam
+					t_annual_query.Text = value
 				Case "daily"
-					t_daily_query.Text = LastParam
+					t_daily_query.Text = value
 				Case Else
 			End Select
 		Loop 
