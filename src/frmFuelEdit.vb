@@ -63,20 +63,20 @@ Friend Class frmFuelEdit
             MsgBox("No Current Rows Found")
             Exit Sub
         Else
-            Dim treerow As Short = 0
-            Dim filerow As Short = 0
+            Dim rownum As Short = 0
+            Dim cellnum As Short = 0
             For Each row As DataRow In entry
                 s = ""
                 For Each field In table.Columns
                     Dim v As String = row(field).ToString
                     If v = "" Then
                         MsgBox("One or more lines is missing data")
-                        DataGrid1.Select(treerow)
+                        DataGrid1.Select(rownum)
                         Exit Sub
                     End If
-                    filerow = filerow + 1
+                    cellnum = cellnum + 1
                 Next
-                treerow = treerow + 1
+                rownum = rownum + 1
             Next
 
             ' Opening for output truncates the file, so every row is validated above before this
@@ -119,8 +119,8 @@ ErrExit:
 	End Sub
 	
 	Private Sub load_form(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-		Dim outfile As Integer
-		Dim test As String
+		Dim infile As Integer
+		Dim txtline As String
         Dim table As DataTable
         Dim newrow As DataRow
         Dim dcName As DataColumn
@@ -142,27 +142,27 @@ ErrExit:
         table.Columns.Add(dcName)
         table.Columns.Add(dcCode)
 
-		outfile = FreeFile
-        FileOpen(outfile, InitFile, OpenMode.Input)
+		infile = FreeFile
+        FileOpen(infile, InitFile, OpenMode.Input)
 
-        Do While Not EOF(outfile)
-            test = LineInput(outfile)
+        Do While Not EOF(infile)
+            txtline = LineInput(infile)
             ' The raw line, before trimming and tab cleanup, goes into the comparison text, so a
             ' file that only differs in whitespace counts as changed when saved.
-            originaltext = originaltext & " " & test
+            originaltext = originaltext & " " & txtline
             'replace tabs with spaces
-            While test.IndexOf(ControlChars.Tab) >= 0
-                test = test.Replace(ControlChars.Tab, " ")
+            While txtline.IndexOf(ControlChars.Tab) >= 0
+                txtline = txtline.Replace(ControlChars.Tab, " ")
             End While
-            test = Trim(test)
+            txtline = Trim(txtline)
             'replace consecutive spaces with one space
-            While test.IndexOf("  ") >= 0
+            While txtline.IndexOf("  ") >= 0
                 ' Repeated because one pass shortens long runs only partly: four spaces become
                 ' two.
-                test = test.Replace("  ", " ")
+                txtline = txtline.Replace("  ", " ")
             End While
             'split at space
-            arr = Split(test, " ", 4, CompareMethod.Binary)
+            arr = Split(txtline, " ", 4, CompareMethod.Binary)
             If (arr.Length >= 2) Then
                 newrow = table.NewRow()
                 newrow("Fuel") = arr(0)
@@ -172,7 +172,7 @@ ErrExit:
                 table.Rows.Add(newrow)
             End If
         Loop
-        FileClose(outfile)
+        FileClose(infile)
 
         DataGrid1.DataSource = table
         Exit Sub
