@@ -582,7 +582,6 @@ Finish:
     ''' Returns False without touching the display when the gif does not exist.
     ''' </summary>
     Public Function ShowImage(ByVal gif As String, ByVal cellsize As Single, ByVal ncols As Single) As Boolean
-        Dim a As Control.ControlCollection
         Dim nrows, newrows, newcols As Integer
         Dim rowmult As Single
         Dim mainrows, maincols As Integer
@@ -595,8 +594,7 @@ Finish:
             Dim objptr As Control
             Dim PB As PictureBox
             Dim LB As Label
-            a = .Controls
-            For Each objptr In a
+            For Each objptr In .Controls
                 ' Only the form's top-level controls are searched. MainForm must hold a PictureBox
                 ' named PictureBox1 and a label named l_scalebar directly, or PB and LB stay
                 ' Nothing and the lines below throw.
